@@ -1,0 +1,65 @@
+Partial Class ucTraining
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents lblBeschriftung As System.Windows.Forms.Label
+    Friend WithEvents lblAktuellerTag As System.Windows.Forms.Label
+    Friend WithEvents btnErnaehrungSpeichern As System.Windows.Forms.Button
+    Friend WithEvents btnErfolgsjounalSpeichern As System.Windows.Forms.Button
+    Friend WithEvents btnTagebuchSpeichern As System.Windows.Forms.Button
+    Friend WithEvents cboZyklen As System.Windows.Forms.ComboBox
+    Friend WithEvents ZyklenBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ErnährungDatenBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Eiweiß_g_kg_IstTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Kohlenhydrate_g_IstTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Kategorie_istComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents TageBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DsVorlagen As Peak_Log.dsVorlagen
+    Friend WithEvents Ernährung_kcal_IstTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ErnährungsKatBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Produktname As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Menge As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Einheit As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SupplementeBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents picUnter As System.Windows.Forms.PictureBox
+    Friend WithEvents ErrorProvider2 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents ErrorProvider3 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents btnaktiverTag As System.Windows.Forms.Button
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Fett_g_sollTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Ernährung_kcal_SollTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Eiweiß_g_kg_SollTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Kohlenhydrate_g_sollTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Eiweiß_g_sollTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Kategorie_sollTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents KörpergewichtTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Eiweiß_g_istTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Fett_g_istTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents lblError As System.Windows.Forms.Label
+    Friend WithEvents MengesollDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ProduktnameDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SupplementReiheBindingSource_ist As System.Windows.Forms.BindingSource
+    Friend WithEvents lsvSupplemente_soll As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lsvSupplemente_ist As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents lblSuppEinheit As System.Windows.Forms.Label
+    Friend WithEvents btnLöscheSupplement As System.Windows.Forms.Button
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents imgListTraining As System.Windows.Forms.ImageList
+    Friend WithEvents CMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+
+End Class

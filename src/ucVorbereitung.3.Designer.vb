@@ -1,0 +1,66 @@
+Partial Class ucVorbereitung
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents picUnterschrift As System.Windows.Forms.PictureBox
+    Friend WithEvents btnUnterschrift As System.Windows.Forms.Button
+    Friend WithEvents numIntensität As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents tbErrorZyklus As System.Windows.Forms.TextBox
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents txtTageszustand As System.Windows.Forms.TextBox
+    Friend WithEvents btnTageszustandlöschen As System.Windows.Forms.Button
+    Friend WithEvents btnNeuerTageszustand As System.Windows.Forms.Button
+    Friend WithEvents lsbTageszustand As System.Windows.Forms.ListBox
+    Friend WithEvents TageszustandBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ÜbungsArtBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents SplitContainer3 As System.Windows.Forms.SplitContainer
+    Friend WithEvents ProduktnameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EinheitDataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents MySettingsBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents txtKennwort As System.Windows.Forms.TextBox
+    Friend WithEvents txtOrt As System.Windows.Forms.TextBox
+    Friend WithEvents txtPLZ As System.Windows.Forms.TextBox
+    Friend WithEvents txtStrasse As System.Windows.Forms.TextBox
+    Friend WithEvents txtNachname As System.Windows.Forms.TextBox
+    Friend WithEvents txtVorname As System.Windows.Forms.TextBox
+    Friend WithEvents chkLastmode As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents chkSplashscreen As System.Windows.Forms.CheckBox
+    Friend WithEvents ofdUnterschrift As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents btnKennwort As System.Windows.Forms.Button
+    Friend WithEvents btndelUnterschrift As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents chkBerechnung As System.Windows.Forms.CheckBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents txtTrainingsdatei As System.Windows.Forms.TextBox
+    Friend WithEvents CMenuTE As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TEUmbenennen As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lsvÜbungen As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents cboFilter As System.Windows.Forms.ComboBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents chkShowColors As System.Windows.Forms.CheckBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents cboFilter1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lsvÜbungen1 As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents LöschenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CMenuÜbung As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TIÜbungumbenennen As System.Windows.Forms.ToolStripMenuItem
+
+End Class
