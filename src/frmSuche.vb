@@ -42,44 +42,44 @@ Public Class frmSuche
             lsvErgebnis.Items.Clear()
             For Each dr As DataRow In _daten.tbl_Zyklen.Rows
                 Zyklusname = dr.Item("Zyklusname")
-                ' Third argument 1 means text comparison, so the match ignores case.
-                If InStr(dr.Item("Bemerkung"), txtSuchbegriff.Text, 1) > 0 Then Additem(Zyklusname, "", "", "", "", "", "", dr.Item("Zyklus_ID"))
+                ' CompareMethod.Text means text comparison, so the match ignores case.
+                If InStr(dr.Item("Bemerkung"), txtSuchbegriff.Text, CompareMethod.Text) > 0 Then Additem(Zyklusname, "", "", "", "", "", "", dr.Item("Zyklus_ID"))
                 ' Ascending date order lists a cycle's hits chronologically.
                 For Each tag As DataRow In _daten.tbl_Tage.Select("Zyklus_id =" & dr.Item("Zyklus_ID"), "Datum asc")
                     Tagname = CDate(tag.Item("Datum")).ToShortDateString
                     If Not Convert.IsDBNull(tag.Item("Bemerkung")) Then
                         ' Each matching field adds its own row. A day matching in Bemerkung and
                         ' Feld2 is listed twice.
-                        If InStr(tag.Item("Bemerkung"), txtSuchbegriff.Text, 1) > 0 Then Additem(Zyklusname, Tagname, "", "", "", "", "", -1)
+                        If InStr(tag.Item("Bemerkung"), txtSuchbegriff.Text, CompareMethod.Text) > 0 Then Additem(Zyklusname, Tagname, "", "", "", "", "", -1)
                     End If
                     If Not Convert.IsDBNull(tag.Item("Feld1")) Then
-                        If InStr(tag.Item("Feld1"), txtSuchbegriff.Text, 1) > 0 Then Additem(Zyklusname, Tagname, "", "", "", "", "", -1)
+                        If InStr(tag.Item("Feld1"), txtSuchbegriff.Text, CompareMethod.Text) > 0 Then Additem(Zyklusname, Tagname, "", "", "", "", "", -1)
                     End If
                     If Not Convert.IsDBNull(tag.Item("Feld2")) Then
-                        If InStr(tag.Item("Feld2"), txtSuchbegriff.Text, 1) > 0 Then Additem(Zyklusname, Tagname, "", "", "", "", "", -1)
+                        If InStr(tag.Item("Feld2"), txtSuchbegriff.Text, CompareMethod.Text) > 0 Then Additem(Zyklusname, Tagname, "", "", "", "", "", -1)
                     End If
                     If Not Convert.IsDBNull(tag.Item("Feld3")) Then
-                        If InStr(tag.Item("Feld3"), txtSuchbegriff.Text, 1) > 0 Then Additem(Zyklusname, Tagname, "", "", "", "", "", -1)
+                        If InStr(tag.Item("Feld3"), txtSuchbegriff.Text, CompareMethod.Text) > 0 Then Additem(Zyklusname, Tagname, "", "", "", "", "", -1)
                     End If
                     If Not Convert.IsDBNull(tag.Item("Feld4")) Then
-                        If InStr(tag.Item("Feld4"), txtSuchbegriff.Text, 1) > 0 Then Additem(Zyklusname, Tagname, "", "", "", "", "", -1)
+                        If InStr(tag.Item("Feld4"), txtSuchbegriff.Text, CompareMethod.Text) > 0 Then Additem(Zyklusname, Tagname, "", "", "", "", "", -1)
                     End If
                     If Not Convert.IsDBNull(tag.Item("Feld5")) Then
-                        If InStr(tag.Item("Feld5"), txtSuchbegriff.Text, 1) > 0 Then Additem(Zyklusname, Tagname, "", "", "", "", "", -1)
+                        If InStr(tag.Item("Feld5"), txtSuchbegriff.Text, CompareMethod.Text) > 0 Then Additem(Zyklusname, Tagname, "", "", "", "", "", -1)
                     End If
 
                     ' Hits below day level carry -1 too, so they also jump by day.
                     For Each TE As DataRow In _daten.tbl_Trainingseinheit.Select("Tag_ID =" & tag.Item("Tag_ID"))
                         TEname = TE.Item("Name")
                         If Not Convert.IsDBNull(TE.Item("Bemerkung")) Then
-                            If InStr(TE.Item("Bemerkung"), txtSuchbegriff.Text, 1) > 0 Then Additem(Zyklusname, Tagname, TEname, "", "", "", "", -1)
+                            If InStr(TE.Item("Bemerkung"), txtSuchbegriff.Text, CompareMethod.Text) > 0 Then Additem(Zyklusname, Tagname, TEname, "", "", "", "", -1)
                         End If
 
                         ' kraftübungen auf diese TE filtern
                         For Each ProgUe As DataRow In _daten.Kraft.Select("TE_ID=" & TE.Item("Trainingseinheit_ID"))
 
                             If Not Convert.IsDBNull(ProgUe.Item("Bemerkung")) Then
-                                If InStr(ProgUe.Item("Bemerkung"), txtSuchbegriff.Text, 1) > 0 Then
+                                If InStr(ProgUe.Item("Bemerkung"), txtSuchbegriff.Text, CompareMethod.Text) > 0 Then
                                     Additem(Zyklusname, Tagname, TEname, ProgUe.Item("Übungsname"), "", "", "", -1)
                                 End If
 
@@ -90,7 +90,7 @@ Public Class frmSuche
                         For Each ProgUe As DataRow In _daten.Ausdauer.Select("TE_ID=" & TE.Item("Trainingseinheit_ID"))
 
                             If Not Convert.IsDBNull(ProgUe.Item("Bemerkung")) Then
-                                If InStr(ProgUe.Item("Bemerkung"), txtSuchbegriff.Text, 1) > 0 Then
+                                If InStr(ProgUe.Item("Bemerkung"), txtSuchbegriff.Text, CompareMethod.Text) > 0 Then
                                     Additem(Zyklusname, Tagname, TEname, "", ProgUe.Item("Übungsname"), "", "", -1)
                                 End If
 
@@ -99,7 +99,7 @@ Public Class frmSuche
 
                         For Each ProgUe As DataRow In _daten.Sonstige.Select("TE_ID=" & TE.Item("Trainingseinheit_ID"))
                             If Not Convert.IsDBNull(ProgUe.Item("Bemerkung")) Then
-                                If InStr(ProgUe.Item("Bemerkung"), txtSuchbegriff.Text, 1) > 0 Then
+                                If InStr(ProgUe.Item("Bemerkung"), txtSuchbegriff.Text, CompareMethod.Text) > 0 Then
                                     Additem(Zyklusname, Tagname, TEname, "", "", ProgUe.Item("Übungsname"), "", -1)
                                 End If
 
@@ -111,7 +111,7 @@ Public Class frmSuche
                     ' Bemerkung aus Ernährung auswerten
                     For Each ProgUe As DataRow In _daten.tbl_Ernährung.Select("Tag_ID=" & tag.Item("Tag_ID"))
                         If Not Convert.IsDBNull(ProgUe.Item("Bemerkung")) Then
-                            If InStr(ProgUe.Item("Bemerkung"), txtSuchbegriff.Text, 1) > 0 Then
+                            If InStr(ProgUe.Item("Bemerkung"), txtSuchbegriff.Text, CompareMethod.Text) > 0 Then
                                 Additem(Zyklusname, Tagname, TEname, "", "", "", ProgUe.Item("Kategorie_soll"), -1)
                             End If
 

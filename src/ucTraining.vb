@@ -144,6 +144,9 @@ Partial Public Class ucTraining
     Event Tag_Gewechselt As Tag_GewechseltEventHandler
     Public Event TE_Gewechselt As TE_GewechseltEventHandler
     Event Übung_Gewechselt As Übung_GewechseltEventHandler
+    Public Delegate Sub Tag_GewechseltEventHandler()
+    Public Delegate Sub TE_GewechseltEventHandler()
+    Public Delegate Sub Übung_GewechseltEventHandler()
 
     ''' <summary>
     ''' A Dim at class level declares a Private field, so these datasets are reachable only inside
@@ -158,5 +161,22 @@ Partial Public Class ucTraining
     ''' </summary>
     Dim str As String
     Dim Tagebuchgeaendert As Boolean
+
+#Region "Eigenschaften"
+    ''' <summary>
+    ''' MainForm sets the templates first, then the training data.
+    ''' </summary>
+    Public WriteOnly Property DatasetVorlagen() As dsVorlagen
+        Set(ByVal value As dsVorlagen)
+            _datenVorlagen = value
+        End Set
+    End Property
+
+    Public WriteOnly Property Dataset() As dsData
+        Set(ByVal value As dsData)
+            _daten = value
+        End Set
+    End Property
+#End Region
 
 End Class

@@ -1,0 +1,64 @@
+Imports System.IO
+Imports System.Windows.Forms
+
+<Collection("Settings")>
+Public Class MainFormTests
+
+    <Fact>
+    Public Sub Start_LoadsTheTrainingFile_InTheLastMode_AndTheMenuSwitchesMode()
+        TrainingFile("Konfiguration")
+        Using form As New MainForm
+            form.Show()
+            Dim daten As dsData = Field(form, "daten")
+            Assert.Equal("Aufbau", daten.tbl_Zyklen(0).Zyklusname)
+            Assert.IsType(Of ucVorbereitung)(form.Panel1.Controls(0))
+
+            form.TrainingToolStripMenuItem.PerformClick()
+            Assert.IsType(Of ucTraining)(form.Panel1.Controls(0))
+            Assert.Equal("Trainingsmodus", Settings.lastMode)
+            Assert.True(form.TrainingToolStripMenuItem.Checked)
+
+            form.VorbereitungToolStripMenuItem.PerformClick()
+            Assert.IsType(Of ucVorbereitung)(form.Panel1.Controls(0))
+            Assert.Equal("Konfiguration", Settings.lastMode)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Closing_WritesBothDataFiles()
+        Dim file As String = TrainingFile("Konfiguration")
+        Dim form As New MainForm
+        form.Show()
+        DirectCast(Field(form, "daten"), dsData).tbl_Zyklen.Addtbl_ZyklenRow("Wettkampf", 75D, "")
+        DirectCast(Field(form, "datenVorlagen"), dsVorlagen).Übungen.AddÜbungenRow("Klimmzug", "Kraft", "Wdh")
+        form.Close()
+
+        Dim daten As New dsData
+        daten.ReadXml(file)
+        Assert.Equal(2, daten.tbl_Zyklen.Count)
+        Dim vorlagen As New dsVorlagen
+        vorlagen.ReadXml(Path.Combine(Path.GetDirectoryName(file), "Vorlagen.xml"))
+        Assert.Equal("Klimmzug", vorlagen.Übungen(0).Übungsname)
+    End Sub
+
+    <Fact>
+    Public Sub Password_FromFrmKennwort_IsAcceptedByTheLogin_AWrongOneRefused()
+        Using kennwort As New frmKennwort, anmeldung As New frmAnmeldung
+            kennwort.Show()
+            kennwort.txtKennwort.Text = "geheim1"
+            kennwort.OK.PerformClick()
+            Assert.True(Settings.Kennwort.Length >= 6)
+
+            anmeldung.Show()
+            anmeldung.PasswordTextBox.Text = "falsch"
+            anmeldung.OK.PerformClick()
+            Assert.NotEqual(DialogResult.OK, anmeldung.DialogResult)
+            Assert.True(anmeldung.lblerror.Visible)
+
+            anmeldung.PasswordTextBox.Text = "geheim1"
+            anmeldung.OK.PerformClick()
+            Assert.Equal(DialogResult.OK, anmeldung.DialogResult)
+        End Using
+        Settings.Kennwort = ""
+    End Sub
+End Class
