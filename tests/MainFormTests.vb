@@ -48,6 +48,10 @@ Public Class MainFormTests
             kennwort.txtKennwort.Text = "geheim1"
             kennwort.OK.PerformClick()
             Assert.True(Settings.Kennwort.Length >= 6)
+            Dim stored As String = Settings.Kennwort
+            Settings.Save()
+            Settings.Reload()
+            Assert.Equal(stored, Settings.Kennwort)
 
             anmeldung.Show()
             anmeldung.PasswordTextBox.Text = "falsch"
