@@ -95,6 +95,8 @@ Partial Public Class ucVorbereitung
             Dim str As String = My.Settings.Datendatei
             txtTrainingsdatei.Text = str
         End If
+        btnBenutzereinstellungenSpeichern.Enabled = True
+        btnKennwort.Enabled = True
     End Sub
 
     Private Sub btnBenutzereinstellungenSpeichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBenutzereinstellungenSpeichern.Click
@@ -102,7 +104,21 @@ Partial Public Class ucVorbereitung
 
     End Sub
 
+    ''' <summary>
+    ''' Counterpart of Einstellungenladen. The password is left out: frmKennwort stores it.
+    ''' </summary>
     Private Sub EinstellungenSpeichern()
+        My.Settings.Vorname = txtVorname.Text
+        My.Settings.Nachname = txtNachname.Text
+        My.Settings.Strasse = txtStrasse.Text
+        My.Settings.PLZ = txtPLZ.Text
+        My.Settings.Ort = txtOrt.Text
+
+        My.Settings.rememberSettings = chkLastmode.Checked
+        My.Settings.Splashscreen = chkSplashscreen.Checked
+        My.Settings.Berechnung = chkBerechnung.Checked
+        My.Settings.Showcolors = chkShowColors.Checked
+        My.Settings.Save()
     End Sub
 
 
@@ -135,34 +151,87 @@ Partial Public Class ucVorbereitung
 
     End Sub
 
+    ''' <summary>
+    ''' An add button is enabled while its table is below its limit, a delete button while its
+    ''' list has an entry.
+    ''' </summary>
     Private Sub CheckAnzahl()
+        PrüfeGrenze(btnNeueEinheit, _data.Einheiten.Count, AnzUebungseinheiten)
+        PrüfeGrenze(btnNeueTageskat, _data.TagesKat.Count, AnzTagesKat)
+        PrüfeGrenze(btnErnährungskathizufügen, _data.ErnährungsKat.Count, AnzErnaehrungskat)
+        PrüfeGrenze(btnNeuerTageszustand, _data.Tageszustand.Count, AnzTageszustand)
+        btnSave.Enabled = True
+        btnNeueTE.Enabled = True
+        btnSupplementHinzufügen.Enabled = True
 
+        btnEinheitLöschen.Enabled = _data.Einheiten.Count > 0
+        btnTageskatlöschen.Enabled = _data.TagesKat.Count > 0
+        btnlöscheErnährungskat.Enabled = _data.ErnährungsKat.Count > 0
+        btnTageszustandlöschen.Enabled = _data.Tageszustand.Count > 0
+        btnLoescheÜbung.Enabled = _data.Übungen.Count > 0
+        btnLöscheTE.Enabled = _data.Trainingseinheiten.Count > 0
+        btnSupplementLöschen.Enabled = _data.Supplemente.Count > 0
+    End Sub
+
+    Private Sub PrüfeGrenze(ByVal btn As Button, ByVal anzahl As Integer, ByVal grenze As Short)
+        btn.Enabled = anzahl < grenze
+        ErrorProvider1.SetError(btn, If(btn.Enabled, "", My.Resources.Meldung_zuvieleEinheiten))
+    End Sub
+
+    ''' <summary>
+    ''' An entry is taken when it is not empty and checkLänge has set no error on its text box.
+    ''' </summary>
+    Private Function EintragGültig(ByVal txt As TextBox) As Boolean
+        Return txt.Text.Length > 0 AndAlso ErrorProvider1.GetError(txt) = ""
+    End Function
+
+    ''' <summary>
+    ''' Deletes the row selected in a list bound to a table (DataRowView) or to a Select (DataRow).
+    ''' </summary>
+    Private Sub LöscheEintrag(ByVal lsb As ListBox)
+        If lsb.SelectedItem IsNot Nothing Then
+            DirectCast(If(TryCast(lsb.SelectedItem, DataRowView)?.Row, lsb.SelectedItem), DataRow).Delete()
+            LoadEinheiten()
+        End If
     End Sub
 
     Private Sub btnNeueEinheit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNeueEinheit.Click
+        If EintragGültig(txtEinheiten) Then
+            _data.Einheiten.AddEinheitenRow(txtEinheiten.Text)
+            txtEinheiten.Text = ""
+            LoadEinheiten()
+        End If
     End Sub
 
 
     Private Sub btnEinheitLöschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEinheitLöschen.Click
-
+        LöscheEintrag(lsbEinheiten)
     End Sub
 
     Private Sub btnNeueTageskat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNeueTageskat.Click
-
+        If EintragGültig(txtTageskat) Then
+            _data.TagesKat.AddTagesKatRow(txtTageskat.Text)
+            txtTageskat.Text = ""
+            LoadEinheiten()
+        End If
     End Sub
 
 
     Private Sub btnTageskatlöschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTageskatlöschen.Click
-
-
+        LöscheEintrag(lsbTageskat)
     End Sub
 
     Private Sub btnErnährungskathizufügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnErnährungskathizufügen.Click
+        If EintragGültig(txtErnährungskat) Then
+            _data.ErnährungsKat.AddErnährungsKatRow(txtErnährungskat.Text)
+            txtErnährungskat.Text = ""
+            LoadEinheiten()
+        End If
     End Sub
 
 
     Private Sub btnlöscheErnährungskat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnlöscheErnährungskat.Click
-
+        LöscheEintrag(lsbErnährungskat)
     End Sub
 #End Region
 
@@ -173,10 +242,15 @@ Partial Public Class ucVorbereitung
     End Sub
 
     Private Sub btnNeuerTageszustand_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNeuerTageszustand.Click
-
+        If EintragGültig(txtTageszustand) Then
+            _data.Tageszustand.AddTageszustandRow(txtTageszustand.Text)
+            txtTageszustand.Text = ""
+            LoadEinheiten()
+        End If
     End Sub
 
     Private Sub btnTageszustandlöschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTageszustandlöschen.Click
+        LöscheEintrag(lsbTageszustand)
     End Sub
 
 #End Region
@@ -302,8 +376,17 @@ Partial Public Class ucVorbereitung
     End Sub
 #End Region
 
+    ''' <summary>
+    ''' Adds an exercise from name, kind and unit. An exercise of kind Sonstige takes no unit.
+    ''' </summary>
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
-
+        If EintragGültig(txtName) AndAlso cboArt.SelectedIndex >= 0 Then
+            Dim Einheit As String = ""
+            If cboEinheiten.Enabled AndAlso cboEinheiten.SelectedIndex >= 0 Then Einheit = cboEinheiten.SelectedValue.ToString
+            _data.Übungen.AddÜbungenRow(txtName.Text, cboArt.SelectedValue.ToString, Einheit)
+            txtName.Text = ""
+            LoadEinheiten()
+        End If
     End Sub
 
     Private Sub cboFiler1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboFilter1.SelectedIndexChanged
@@ -368,6 +451,12 @@ Partial Public Class ucVorbereitung
         End If
     End Sub
     Private Sub btnLoescheÜbung_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLoescheÜbung.Click
+        If lsvÜbungen.SelectedItems.Count > 0 Then
+            If MessageBox.Show("Wollen Sie die Übung '" & Me.lsvÜbungen.SelectedItems(0).Text & "' wirklich löschen?", "Übung löschen", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
+                Me._data.Übungen.RemoveÜbungenRow(Me._data.Übungen.FindByÜbungs_ID(CInt(Me.lsvÜbungen.SelectedItems(0).Tag)))
+                Me.LoadEinheiten()
+            End If
+        End If
     End Sub
 
 #Region "Training Einheit"
@@ -407,10 +496,16 @@ Partial Public Class ucVorbereitung
     End Sub
 
     Private Sub btnNeueTE_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnNeueTE.Click
+        frmNeueTE.DatenVorlagen = _data
+        If frmNeueTE.ShowDialog() = DialogResult.OK Then
+            Load_TETree()
+            CheckAnzahl()
+        End If
     End Sub
 #End Region '-------------------------------------------------
 
     Private Sub btnLöscheTE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLöscheTE.Click
+        LöscheTE()
     End Sub
     Public Sub LöscheTE()
         'Lösche die gesamte Trainingseinheit , bzw alle Übungen der Trainingseinheit

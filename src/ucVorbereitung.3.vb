@@ -150,7 +150,13 @@ Partial Public Class ucVorbereitung
     End Sub
 
     Private Sub btnSupplementHinzufügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSupplementHinzufügen.Click
-
+        If txtSupplementname.Text.Length > 0 Then
+            _data.Supplemente.AddSupplementeRow(txtSupplementname.Text, txtSupplementEinheit.Text)
+            _data.AcceptChanges()
+            txtSupplementname.Text = ""
+            txtSupplementEinheit.Text = ""
+            CheckAnzahl()
+        End If
     End Sub
     ''' <summary>
     ''' Flags the control once its text length reaches länge, so länge = 21 allows 20 characters.
@@ -264,7 +270,11 @@ Partial Public Class ucVorbereitung
     End Sub
 
     Private Sub btnSupplementLöschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSupplementLöschen.Click
-
+        If SupplementeBindingSource.Current IsNot Nothing Then
+            CType(SupplementeBindingSource.Current, DataRowView).Row.Delete()
+            _data.AcceptChanges()
+            CheckAnzahl()
+        End If
     End Sub
 
     Private Sub trvTE_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles trvTE.MouseDown

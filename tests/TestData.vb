@@ -35,6 +35,16 @@ Friend Module TestData
         Return file
     End Function
 
+    ''' <summary>Brings the button's tab pages to the front, as a user would, then clicks it.</summary>
+    Friend Sub Klick(ByVal btn As Windows.Forms.Button)
+        Dim c As Windows.Forms.Control = btn
+        While c IsNot Nothing
+            If TypeOf c Is Windows.Forms.TabPage Then DirectCast(c.Parent, Windows.Forms.TabControl).SelectedTab = DirectCast(c, Windows.Forms.TabPage)
+            c = c.Parent
+        End While
+        btn.PerformClick()
+    End Sub
+
     Friend Function Field(ByVal target As Object, ByVal name As String) As Object
         Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
     End Function

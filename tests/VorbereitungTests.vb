@@ -1,0 +1,115 @@
+Imports System.IO
+Imports System.Windows.Forms
+
+<Collection("Settings")>
+Public Class VorbereitungTests
+    Implements IDisposable
+
+    Private ReadOnly host As New Form
+    Private ReadOnly page As New ucVorbereitung
+    Private ReadOnly vorlagen As New dsVorlagen
+
+    Public Sub New()
+        vorlagen.ReadXml(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Daten", "Vorlagen.xml"))
+        page.Parent = host
+        page.Dock = DockStyle.Fill
+        page.Dataset = vorlagen
+        host.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        host.Dispose()
+    End Sub
+
+    Private Function Kategorien() As String()
+        Return vorlagen.TagesKat.Rows.Cast(Of dsVorlagen.TagesKatRow)().Select(Function(r) r.Kategorie).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub Entries_AreAdded_ButNotEmptyOrTooLong_AndTheSelectedOneIsDeleted()
+        page.txtTageskat.Text = "Regeneration"
+        Klick(page.btnNeueTageskat)
+        page.txtTageskat.Text = ""
+        Klick(page.btnNeueTageskat)
+        page.txtTageskat.Text = New String("x"c, 20)
+        Klick(page.btnNeueTageskat)
+        Assert.Equal({"Regeneration"}, Kategorien())
+
+        page.txtEinheiten.Text = "kg"
+        Klick(page.btnNeueEinheit)
+        page.txtErnährungskat.Text = "Diät"
+        Klick(page.btnErnährungskathizufügen)
+        page.txtTageszustand.Text = "erholt"
+        Klick(page.btnNeuerTageszustand)
+        Assert.Equal("kg", vorlagen.Einheiten(0).Einheit)
+        Assert.Equal("Diät", vorlagen.ErnährungsKat(0).Kategorie)
+        Assert.Equal("erholt", vorlagen.Tageszustand(0).Tagessollzustand)
+
+        page.lsbTageskat.SelectedIndex = 0
+        Klick(page.btnTageskatlöschen)
+        page.lsbTageszustand.SelectedIndex = 0
+        Klick(page.btnTageszustandlöschen)
+        Assert.Empty(Kategorien())
+        Assert.Equal(0, vorlagen.Tageszustand.Count)
+        Assert.False(page.btnTageskatlöschen.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub ReachingALimit_DisablesAdding()
+        For i As Integer = 1 To 29
+            vorlagen.TagesKat.AddTagesKatRow("Kat" & i)
+        Next
+        page.Dataset = vorlagen
+        Assert.True(page.btnNeueTageskat.Enabled)
+        page.txtTageskat.Text = "Kat30"
+        Klick(page.btnNeueTageskat)
+        Assert.Equal(30, vorlagen.TagesKat.Count)
+        Assert.False(page.btnNeueTageskat.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub Exercise_TakesNameKindAndUnit_ButNoUnitForSonstige()
+        vorlagen.Einheiten.AddEinheitenRow("kg")
+        page.Dataset = vorlagen
+        page.txtName.Text = "Kniebeuge"
+        page.cboArt.SelectedValue = "Kraft"
+        page.cboEinheiten.SelectedValue = "kg"
+        Klick(page.btnSave)
+        page.txtName.Text = "Dehnen"
+        page.cboArt.SelectedValue = "Sonstige"
+        page.cboEinheiten.SelectedValue = "kg"
+        Klick(page.btnSave)
+
+        Dim rows = vorlagen.Übungen.Rows.Cast(Of dsVorlagen.ÜbungenRow)().ToDictionary(Function(r) r.Übungsname)
+        Assert.Equal("Kraft", rows("Kniebeuge").Art)
+        Assert.Equal("kg", rows("Kniebeuge").Einheit)
+        Assert.Equal("Sonstige", rows("Dehnen").Art)
+        Assert.Equal("", rows("Dehnen").Einheit)
+        Assert.Equal(2, page.lsvÜbungen.Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Supplement_IsAddedAndDeleted()
+        page.txtSupplementname.Text = "Zink"
+        page.txtSupplementEinheit.Text = "mg"
+        Klick(page.btnSupplementHinzufügen)
+        Assert.Equal("mg", vorlagen.Supplemente(0).Einheit)
+        Klick(page.btnSupplementLöschen)
+        Assert.Equal(0, vorlagen.Supplemente.Count)
+    End Sub
+
+    <Fact>
+    Public Sub SaveButton_StoresTheUserFieldsAndOptions()
+        page.txtVorname.Text = "Anna"
+        page.txtPLZ.Text = "12345"
+        page.chkBerechnung.Checked = True
+        Klick(page.btnBenutzereinstellungenSpeichern)
+        Assert.Equal("Anna", Settings.Vorname)
+        Assert.Equal("12345", Settings.PLZ)
+        Assert.True(Settings.Berechnung)
+
+        page.txtPLZ.Text = "123x"
+        Assert.False(page.btnBenutzereinstellungenSpeichern.Enabled)
+        Settings.Berechnung = False
+    End Sub
+End Class
