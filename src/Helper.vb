@@ -468,7 +468,8 @@ Public Class Helper
             If Not row.IsNachtruheNull Then
                 .Nachtruhe = row.Nachtruhe
             End If
-            If Not row.IsRuhepulsNull Then
+            ' 0 is the column's default and means not measured; the property takes 20 to 180.
+            If Not row.IsRuhepulsNull AndAlso row.Ruhepuls <> 0 Then
                 .Ruhepuls = row.Ruhepuls
             End If
             If Not row.IsSchlafqualitätNull Then
@@ -526,6 +527,11 @@ Public Class Helper
             .Entspannung = tag.Entspannung
             .Bemerkung_Supplement = tag.Bemerkung_Supplement
         End With
+        ' With "Automatische Mittelwertberechnung" on, a measured value fills the gap days before it.
+        If My.Settings.Berechnung Then
+            If tag.Gewicht > 0 Then AutoberechnungGewicht(row.Zyklus_ID, tag.Gewicht, tag.Datum)
+            If tag.Körperfett > 0 Then AutoberechnungKörperfett(row.Zyklus_ID, tag.Körperfett, tag.Datum)
+        End If
         ' SaveData writes the whole dataset, so any other pending edits are saved together with
         ' this day.
         _daten.AcceptChanges()

@@ -169,14 +169,250 @@ Partial Public Class ucTraining
     Public WriteOnly Property DatasetVorlagen() As dsVorlagen
         Set(ByVal value As dsVorlagen)
             _datenVorlagen = value
+            ErnährungsKatBindingSource.DataSource = _datenVorlagen
+            SupplementeBindingSource.DataSource = _datenVorlagen
         End Set
     End Property
 
     Public WriteOnly Property Dataset() As dsData
         Set(ByVal value As dsData)
             _daten = value
+            clsHelper = New Helper(_daten, _datenVorlagen)
+            LadeZyklen()
         End Set
     End Property
+#End Region
+
+#Region "Zyklus und Tag wählen"
+    Private Sub LadeZyklen()
+        Trainingszyklen = clsHelper.HoleZyklen()
+        ZyklenBindingSource.DataSource = Trainingszyklen
+        ZeigeZyklus(TryCast(ZyklenBindingSource.Current, Zyklus))
+    End Sub
+
+    ''' <summary>
+    ''' Reloads the cycles from the data and shows the cycle and day that were shown before.
+    ''' </summary>
+    Private Sub NeuLaden()
+        Dim Zyklus_ID As Integer = act_Zyklus_ID
+        Dim Tag_ID As Integer = act_Tag_ID
+        LadeZyklen()
+        Dim z As Zyklus = Trainingszyklen.FirstOrDefault(Function(x) x.Zyklus_ID = Zyklus_ID)
+        If z IsNot Nothing Then
+            ZyklenBindingSource.Position = Trainingszyklen.IndexOf(z)
+            ZeigeZyklus(z)
+            Dim t As Trainingstag = z.Tage.FirstOrDefault(Function(x) x.Tag_ID = Tag_ID)
+            If t IsNot Nothing Then ZeigeTag(t)
+        End If
+    End Sub
+
+    Private Sub cboZyklen_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboZyklen.SelectedIndexChanged
+        If TypeOf cboZyklen.SelectedItem Is Zyklus AndAlso cboZyklen.SelectedItem IsNot currentZyklus Then
+            ZeigeZyklus(CType(cboZyklen.SelectedItem, Zyklus))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Marks the cycle's training days in the calendar and shows its active day.
+    ''' </summary>
+    Private Sub ZeigeZyklus(ByVal z As Zyklus)
+        currentZyklus = z
+        Kalender.RemoveAllBoldedDates()
+        If z Is Nothing Then
+            act_Zyklus_ID = 0
+            ZeigeTag(Nothing)
+        Else
+            act_Zyklus_ID = z.Zyklus_ID
+            For Each t As Trainingstag In z.Tage
+                Kalender.AddBoldedDate(t.Datum)
+            Next
+            Kalender.UpdateBoldedDates()
+            ZeigeTag(AktiverTag())
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The active day is today's day of the cycle, else its first day.
+    ''' </summary>
+    Private Function AktiverTag() As Trainingstag
+        If currentZyklus Is Nothing OrElse currentZyklus.Tage.Count = 0 Then Return Nothing
+        Return If(SucheTag(Date.Today), currentZyklus.Tage(0))
+    End Function
+
+    Private Function SucheTag(ByVal Datum As Date) As Trainingstag
+        Return currentZyklus.Tage.FirstOrDefault(Function(t) t.Datum.Date = Datum.Date)
+    End Function
+
+    Private Sub Kalender_DateChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DateRangeEventArgs) Handles Kalender.DateChanged
+        If KalenderChancedDate OrElse currentZyklus Is Nothing Then Exit Sub
+        ZeigeTag(SucheTag(e.Start))
+    End Sub
+
+    Private Sub btnaktiverTag_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnaktiverTag.Click
+        ZeigeTag(AktiverTag())
+    End Sub
+
+    Private Sub ZeigeTag(ByVal tag As Trainingstag)
+        current_Tag = tag
+        trvTE.Nodes.Clear()
+        TabPageTraining.Controls.Clear()
+        If tag Is Nothing Then
+            act_Tag_ID = 0
+            lblAktuellerTag.Text = ""
+            lblSollzustand.Text = ""
+        Else
+            act_Tag_ID = tag.Tag_ID
+            lblAktuellerTag.Text = clsHelper.HoleWochentag(tag.Datum, False) & ", " & tag.Datum.ToShortDateString
+            lblSollzustand.Text = tag.Tagessollzustand
+            TageBindingSource.Position = currentZyklus.Tage.IndexOf(tag)
+            KalenderChancedDate = True
+            Kalender.SetDate(tag.Datum)
+            KalenderChancedDate = False
+            LadeBaum()
+        End If
+        MenüsAktualisieren()
+        RaiseEvent Tag_Gewechselt()
+    End Sub
+#End Region
+
+#Region "Baum und Detailansichten"
+    ''' <summary>
+    ''' The day is the root, its units beneath it, and each unit's exercises in position order;
+    ''' Kraft, Ausdauer and Sonstige share one numbering.
+    ''' </summary>
+    Private Sub LadeBaum()
+        trvTE.BeginUpdate()
+        trvTE.Nodes.Clear()
+        Dim tagNode As TreeNode = trvTE.Nodes.Add(Knotentext(current_Tag))
+        tagNode.Tag = current_Tag
+        For Each te As Trainingseinheit In current_Tag.Trainingseinheiten.OrderBy(Function(t) t.Position)
+            Dim teNode As TreeNode = tagNode.Nodes.Add(Knotentext(te))
+            teNode.Tag = te
+            Dim übungen As IEnumerable(Of BaseÜbung) = te.KraftÜbungen.Cast(Of BaseÜbung)().Concat(te.AusdauerÜbungen).Concat(te.SonstigeÜbungen)
+            For Each übung As BaseÜbung In übungen.OrderBy(Function(ü) ü.pos)
+                teNode.Nodes.Add(Knotentext(übung)).Tag = übung
+            Next
+        Next
+        trvTE.ExpandAll()
+        trvTE.EndUpdate()
+        trvTE.SelectedNode = tagNode
+    End Sub
+
+    Private Function Knotentext(ByVal obj As Object) As String
+        Select Case True
+            Case TypeOf obj Is Trainingstag
+                Dim t As Trainingstag = CType(obj, Trainingstag)
+                Return clsHelper.HoleWochentag(t.Datum, True) & t.Datum.ToShortDateString & If(String.IsNullOrEmpty(t.Kategorie), "", " - " & t.Kategorie)
+            Case TypeOf obj Is Trainingseinheit
+                Dim te As Trainingseinheit = CType(obj, Trainingseinheit)
+                Return te.Startzeit.ToShortTimeString & " " & te.Name
+            Case TypeOf obj Is KraftÜbung
+                Dim k As KraftÜbung = CType(obj, KraftÜbung)
+                Return k.Übungsname & If(String.IsNullOrEmpty(k.Satz_ist), "", " (" & k.Satz_ist & " x " & k.Wh_ist & ")")
+            Case TypeOf obj Is AusdauerÜbung
+                Dim a As AusdauerÜbung = CType(obj, AusdauerÜbung)
+                Return a.Übungsname & If(String.IsNullOrEmpty(a.Dauer_ist), "", " (" & a.Dauer_ist & ")")
+            Case Else
+                Dim so As SonstigeÜbung = CType(obj, SonstigeÜbung)
+                Return so.Übungsname & If(String.IsNullOrEmpty(so.Dauer_ist), "", " (" & so.Dauer_ist & ")")
+        End Select
+    End Function
+
+    ''' <summary>
+    ''' Shows the detail control of the selected day, unit or exercise in the Training tab.
+    ''' </summary>
+    Private Sub trvTE_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles trvTE.AfterSelect
+        currentnode = e.Node
+        Dim ctrl As Control
+        Select Case True
+            Case TypeOf e.Node.Tag Is Trainingstag
+                If ctrlTrainingsdaten Is Nothing Then ctrlTrainingsdaten = New ucTrainingsdaten
+                ctrlTrainingsdaten.Trainingsdaten = current_Tag
+                ctrl = ctrlTrainingsdaten
+            Case TypeOf e.Node.Tag Is Trainingseinheit
+                If ctrlTE Is Nothing Then ctrlTE = New ucTrainingseinheit
+                ctrlTE.TEDaten = CType(e.Node.Tag, Trainingseinheit)
+                act_TE_ID = ctrlTE.TEDaten.Trainingseinheit_ID
+                ctrl = ctrlTE
+                RaiseEvent TE_Gewechselt()
+            Case Else
+                act_TE_ID = CType(e.Node.Parent.Tag, Trainingseinheit).Trainingseinheit_ID
+                act_ÜbungsIndex = e.Node.Index
+                If TypeOf e.Node.Tag Is KraftÜbung Then
+                    If ctrlKraft Is Nothing Then ctrlKraft = New ucKraft
+                    ctrlKraft.KraftDaten = CType(e.Node.Tag, KraftÜbung)
+                    act_Übungs_ID = ctrlKraft.KraftDaten.ID
+                    act_übungsart = ctrlKraft.KraftDaten.Art
+                    ctrl = ctrlKraft
+                ElseIf TypeOf e.Node.Tag Is AusdauerÜbung Then
+                    If ctrlAusdauer Is Nothing Then ctrlAusdauer = New ucAusdauer
+                    ctrlAusdauer.AusdauerDaten = CType(e.Node.Tag, AusdauerÜbung)
+                    act_Übungs_ID = ctrlAusdauer.AusdauerDaten.ID
+                    act_übungsart = "Ausdauer"
+                    ctrl = ctrlAusdauer
+                Else
+                    If ctrlSonstige Is Nothing Then ctrlSonstige = New ucSonstige
+                    ctrlSonstige.SonstigeDaten = CType(e.Node.Tag, SonstigeÜbung)
+                    act_Übungs_ID = ctrlSonstige.SonstigeDaten.ID
+                    act_übungsart = "Sonstige"
+                    ctrl = ctrlSonstige
+                End If
+                RaiseEvent Übung_Gewechselt()
+        End Select
+        TabPageTraining.Controls.Clear()
+        ctrl.Dock = DockStyle.Fill
+        TabPageTraining.Controls.Add(ctrl)
+        MenüsAktualisieren()
+    End Sub
+
+    ''' <summary>
+    ''' The menu items are enabled for what is chosen: a cycle, a day, a unit or an exercise.
+    ''' </summary>
+    Private Sub MenüsAktualisieren()
+        Dim Ebene As Integer = If(trvTE.SelectedNode Is Nothing, -1, trvTE.SelectedNode.Level)
+        TrainingszyklusLöschenToolStripMenuItem.Enabled = currentZyklus IsNot Nothing
+        VorhandenenZyklusKopierenToolStripMenuItem.Enabled = currentZyklus IsNot Nothing
+        TagEinfügenToolStripMenuItem1.Enabled = currentZyklus IsNot Nothing
+        TagLöschenToolStripMenuItem1.Enabled = current_Tag IsNot Nothing
+        TrainingseinheitEinfügenToolStripMenuItem1.Enabled = current_Tag IsNot Nothing
+        TrainingseinheitLöschenToolStripMenuItem.Enabled = Ebene = 1
+        ÜbungEinfügenToolStripMenuItem1.Enabled = Ebene >= 1
+        ÜbungLöschenToolStripMenuItem1.Enabled = Ebene = 2
+        ToolStripMenuItem2.Enabled = TagEinfügenToolStripMenuItem1.Enabled
+        ToolStripMenuItem3.Enabled = TagLöschenToolStripMenuItem1.Enabled
+        ToolStripMenuItem4.Enabled = TrainingseinheitEinfügenToolStripMenuItem1.Enabled
+        ToolStripMenuItem5.Enabled = TrainingseinheitLöschenToolStripMenuItem.Enabled
+        ToolStripMenuItem6.Enabled = ÜbungEinfügenToolStripMenuItem1.Enabled
+        ToolStripMenuItem7.Enabled = ÜbungLöschenToolStripMenuItem1.Enabled
+    End Sub
+
+    ''' <summary>
+    ''' A saved day is read back with its cycle, since the mean-value fill may change other days.
+    ''' </summary>
+    Private Sub ctrlTrainingsdaten_Datenspeichern() Handles ctrlTrainingsdaten.Datenspeichern
+        clsHelper.SpeichereTrainingstag(current_Tag)
+        NeuLaden()
+    End Sub
+
+    Private Sub ctrlTE_Datenspeichern() Handles ctrlTE.Datenspeichern
+        clsHelper.SpeichereTE(ctrlTE.TEDaten)
+        currentnode.Text = Knotentext(currentnode.Tag)
+    End Sub
+
+    Private Sub ctrlKraft_Datenspeichern() Handles ctrlKraft.Datenspeichern
+        clsHelper.SpeichereKraftÜbung(ctrlKraft.KraftDaten)
+        currentnode.Text = Knotentext(currentnode.Tag)
+    End Sub
+
+    Private Sub ctrlAusdauer_Datenspeichern() Handles ctrlAusdauer.Datenspeichern
+        clsHelper.SpeichereAusdauerÜbung(ctrlAusdauer.AusdauerDaten)
+        currentnode.Text = Knotentext(currentnode.Tag)
+    End Sub
+
+    Private Sub ctrlSonstige_Datenspeichern() Handles ctrlSonstige.Datenspeichern
+        clsHelper.SpeichereSonstigeÜbung(ctrlSonstige.SonstigeDaten)
+        currentnode.Text = Knotentext(currentnode.Tag)
+    End Sub
 #End Region
 
 End Class

@@ -49,3 +49,44 @@ Friend Module TestData
         Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
     End Function
 End Module
+
+''' <summary>A training file with one cycle of three days; the first day holds a unit with one
+''' exercise of each kind in the order Ausdauer, Kraft, Sonstige.</summary>
+Friend Class TrainingsDaten
+    Friend ReadOnly Daten As New dsData
+    Friend ReadOnly Datei As String
+    Friend ReadOnly Zyklus As dsData.tbl_ZyklenRow
+    Friend ReadOnly Tage As New List(Of dsData.tbl_TageRow)
+    Friend ReadOnly Einheit As dsData.tbl_TrainingseinheitRow
+
+    Friend Sub New()
+        Datei = TrainingFile("Trainingsmodus")
+        Zyklus = Daten.tbl_Zyklen.Addtbl_ZyklenRow("Aufbau", 80D, "")
+        For i As Integer = 0 To 2
+            ' only the columns the cycle wizard fills in
+            Dim tag As dsData.tbl_TageRow = Daten.tbl_Tage.Newtbl_TageRow()
+            tag.Datum = New Date(2026, 3, 2).AddDays(i)
+            tag.Uhrzeit_d_Messung = New Date(2026, 3, 2, 8, 0, 0)
+            tag.Zyklus_ID = Zyklus.Zyklus_ID
+            tag.Schlafqualität = 1
+            tag.Allgemeine_Verfassung = 1
+            tag.Kategorie = "Training"
+            tag.Tagessollzustand = "normal"
+            Daten.tbl_Tage.Addtbl_TageRow(tag)
+            Tage.Add(tag)
+        Next
+        Einheit = Daten.tbl_Trainingseinheit.Addtbl_TrainingseinheitRow(Tage(0), "Beine", "", New Date(2026, 3, 2, 9, 0, 0), 1, "")
+        Daten.Kraft.AddKraftRow("Kraft", "", Einheit.Trainingseinheit_ID, "Kniebeuge", "kg", 2, "", "", "10", "", "", "3", "", "")
+        Daten.Ausdauer.AddAusdauerRow("Ausdauer", Einheit.Trainingseinheit_ID, "", "Laufen", "km", 1, "20", "", "", "")
+        Daten.Sonstige.AddSonstigeRow("", Einheit.Trainingseinheit_ID, "Dehnen", "", "Sonstige", 3, "10", "")
+        Daten.AcceptChanges()
+        Daten.WriteXml(Datei)
+    End Sub
+
+    ''' <summary>The training file as the program wrote it.</summary>
+    Friend Function Gelesen() As dsData
+        Dim ds As New dsData
+        ds.ReadXml(Datei)
+        Return ds
+    End Function
+End Class
