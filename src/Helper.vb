@@ -14,7 +14,7 @@ Public Class Helper
     ''' Speichert die Trainingsdaten in die Datenbank
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub SaveData()
+    Friend Sub SaveData()
 
         ' The whole dataset is written to the file named in My.Settings.Datendatei. Any exception
         ' is caught and dropped, so callers get no sign of a failed write.

@@ -1582,9 +1582,9 @@ Partial Public Class dsVorlagen
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
         
-        Private columnTageszustand_ID As Global.System.Data.DataColumn
-        
         Private columnTagessollzustand As Global.System.Data.DataColumn
+        
+        Private columnTageszustand_ID As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
@@ -1619,16 +1619,16 @@ Partial Public Class dsVorlagen
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property Tageszustand_IDColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property TagessollzustandColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnTageszustand_ID
+                Return Me.columnTagessollzustand
             End Get
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property TagessollzustandColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property Tageszustand_IDColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnTagessollzustand
+                Return Me.columnTageszustand_ID
             End Get
         End Property
         
@@ -1663,7 +1663,7 @@ Partial Public Class dsVorlagen
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Overloads Function AddTageszustandRow(ByVal Tagessollzustand As String) As TageszustandRow
             Dim rowTageszustandRow As TageszustandRow = CType(Me.NewRow,TageszustandRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Tagessollzustand}
+            Dim columnValuesArray() As Object = New Object() {Tagessollzustand, Nothing}
             rowTageszustandRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowTageszustandRow)
             Return rowTageszustandRow
@@ -1693,16 +1693,16 @@ Partial Public Class dsVorlagen
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Friend Sub InitVars()
-            Me.columnTageszustand_ID = MyBase.Columns("Tageszustand_ID")
             Me.columnTagessollzustand = MyBase.Columns("Tagessollzustand")
+            Me.columnTageszustand_ID = MyBase.Columns("Tageszustand_ID")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitClass()
-            Me.columnTageszustand_ID = New Global.System.Data.DataColumn("Tageszustand_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTageszustand_ID)
             Me.columnTagessollzustand = New Global.System.Data.DataColumn("Tagessollzustand", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTagessollzustand)
+            Me.columnTageszustand_ID = New Global.System.Data.DataColumn("Tageszustand_ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTageszustand_ID)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTageszustand_ID}, true))
             Me.columnTageszustand_ID.AutoIncrement = true
             Me.columnTageszustand_ID.AllowDBNull = false

@@ -1178,16 +1178,6 @@ Partial Public Class dsVorlagen
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property Tageszustand_ID() As Integer
-            Get
-                Return CType(Me(Me.tableTageszustand.Tageszustand_IDColumn),Integer)
-            End Get
-            Set
-                Me(Me.tableTageszustand.Tageszustand_IDColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Property Tagessollzustand() As String
             Get
                 Try 
@@ -1198,6 +1188,16 @@ Partial Public Class dsVorlagen
             End Get
             Set
                 Me(Me.tableTageszustand.TagessollzustandColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property Tageszustand_ID() As Integer
+            Get
+                Return CType(Me(Me.tableTageszustand.Tageszustand_IDColumn),Integer)
+            End Get
+            Set
+                Me(Me.tableTageszustand.Tageszustand_IDColumn) = value
             End Set
         End Property
         

@@ -415,4 +415,140 @@ Partial Public Class ucTraining
     End Sub
 #End Region
 
+#Region "Menüs"
+    Private Sub ucTraining_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        trvTE.ContextMenuStrip = CMenuStrip1
+    End Sub
+
+    Private Sub NeuerTrRainingszyklusToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeuerTrRainingszyklusToolStripMenuItem.Click
+        Using frm As New frmNeuerZyklus
+            frm.Trainingszyklen = Trainingszyklen
+            frm.Dataset = _daten
+            frm.DatasetVorlagen = _datenVorlagen
+            If frm.ShowDialog() = DialogResult.OK Then clsHelper.SaveData()
+        End Using
+        NeuLaden()
+    End Sub
+
+    Private Sub VorhandenenZyklusKopierenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VorhandenenZyklusKopierenToolStripMenuItem.Click
+        Using frm As New frmZyklusvonVorlage
+            frm.Daten = _daten
+            frm.DatenVorlagen = _datenVorlagen
+            If frm.ShowDialog() = DialogResult.OK Then clsHelper.SaveData()
+        End Using
+        NeuLaden()
+    End Sub
+
+    ''' <summary>
+    ''' The data set's cascade removes the cycle's days, units and exercises with it.
+    ''' </summary>
+    Private Sub TrainingszyklusLöschenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrainingszyklusLöschenToolStripMenuItem.Click
+        If MessageBox.Show("Wollen Sie den Trainingszyklus '" & currentZyklus.Zyklusname & "' mit allen Tagen löschen?", "Löschen", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = DialogResult.OK Then
+            LöscheZyklus()
+        End If
+    End Sub
+
+    Private Sub LöscheZyklus()
+        _daten.tbl_Zyklen.FindByZyklus_ID(act_Zyklus_ID).Delete()
+        _daten.AcceptChanges()
+        clsHelper.SaveData()
+        LadeZyklen()
+    End Sub
+
+    Private Sub TagEinfügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TagEinfügenToolStripMenuItem1.Click, ToolStripMenuItem2.Click
+        Using frm As New frmTag
+            frm.Daten = _daten
+            frm.DatenVorlagen = _datenVorlagen
+            frm.Tag_ID = act_Tag_ID
+            frm.Zyklus_ID = act_Zyklus_ID
+            frm.Trainingszyklen = Trainingszyklen
+            frm.EinfügeDatum = If(current_Tag Is Nothing, Date.Today, current_Tag.Datum)
+            If frm.ShowDialog() = DialogResult.OK Then clsHelper.SaveData()
+        End Using
+        NeuLaden()
+    End Sub
+
+    Private Sub TagLöschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TagLöschenToolStripMenuItem1.Click, ToolStripMenuItem3.Click
+        If MessageBox.Show("Wollen Sie den Tag " & lblAktuellerTag.Text & " löschen?", "Löschen", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = DialogResult.OK Then
+            clsHelper.LöscheTag(act_Tag_ID)
+            NeuLaden()
+        End If
+    End Sub
+
+    Private Sub TrainingseinheitEinfügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrainingseinheitEinfügenToolStripMenuItem1.Click, ToolStripMenuItem4.Click
+        Using frm As New frmTEEinfügen
+            frm.Daten = _daten
+            frm.DatenVorlagen = _datenVorlagen
+            frm.Tag_ID = act_Tag_ID
+            If frm.ShowDialog() = DialogResult.OK Then NeuLaden()
+        End Using
+    End Sub
+
+    Private Sub TrainingseinheitLöschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrainingseinheitLöschenToolStripMenuItem.Click, ToolStripMenuItem5.Click
+        If MessageBox.Show(My.Resources.Meldung_Lösche_trainingseinheit, "Löschen", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = DialogResult.OK Then
+            clsHelper.LöscheTrainingseinheit(act_TE_ID)
+            NeuLaden()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A new exercise goes in after the unit's last one.
+    ''' </summary>
+    Private Sub ÜbungEinfügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÜbungEinfügenToolStripMenuItem1.Click, ToolStripMenuItem6.Click
+        Dim teNode As TreeNode = If(currentnode.Level = 2, currentnode.Parent, currentnode)
+        Using frm As New frmÜbungEinfügen
+            frm.Daten = _daten
+            frm.DatenVorlagen = _datenVorlagen
+            frm.Trainingseinheit_ID = act_TE_ID
+            frm.Zyklus_ID = act_Zyklus_ID
+            frm.Übungsposition = teNode.Nodes.Count + 1
+            If frm.ShowDialog() = DialogResult.OK Then NeuLaden()
+        End Using
+    End Sub
+
+    Private Sub ÜbungLöschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÜbungLöschenToolStripMenuItem1.Click, ToolStripMenuItem7.Click
+        If MessageBox.Show("Wollen Sie die Übung " & currentnode.Text & " löschen?", "Löschen", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = DialogResult.OK Then
+            LöscheÜbung()
+        End If
+    End Sub
+
+    Private Sub LöscheÜbung()
+        Select Case act_übungsart
+            Case "Kraft"
+                clsHelper.LöscheKraftÜbung(act_Übungs_ID)
+            Case "Kraftausdauer"
+                clsHelper.LöscheKraftausdauerÜbung(act_Übungs_ID)
+            Case "Ausdauer"
+                clsHelper.LöscheAusdauerÜbung(act_Übungs_ID)
+            Case "Sonstige"
+                clsHelper.LöscheSonstigeÜbung(act_Übungs_ID)
+        End Select
+        NeuLaden()
+    End Sub
+
+    ''' <summary>
+    ''' A hit on a day carries -1 as its cycle; the day is then looked up by its date.
+    ''' </summary>
+    Private Sub ToolStripMenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem8.Click
+        frmSuche.Übungsdaten = _daten
+        If frmSuche.ShowDialog() = DialogResult.OK Then
+            GeheZu(frmSuche.GesuchterZyklus, frmSuche.GesuchterTag)
+        End If
+    End Sub
+
+    Private Sub GeheZu(ByVal Zyklus_ID As Integer, ByVal Datum As Date)
+        Dim z As Zyklus = Trainingszyklen.FirstOrDefault(Function(x) x.Zyklus_ID = Zyklus_ID OrElse (Zyklus_ID = -1 AndAlso x.Tage.Any(Function(t) t.Datum.Date = Datum.Date)))
+        If z Is Nothing Then Exit Sub
+        ZyklenBindingSource.Position = Trainingszyklen.IndexOf(z)
+        ZeigeZyklus(z)
+        If Zyklus_ID = -1 Then ZeigeTag(SucheTag(Datum))
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        frmAusdruck.Daten = _daten
+        If current_Tag IsNot Nothing Then frmAusdruck.dtVon.Value = current_Tag.Datum
+        frmAusdruck.ShowDialog()
+    End Sub
+#End Region
+
 End Class

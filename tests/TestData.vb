@@ -45,6 +45,10 @@ Friend Module TestData
         btn.PerformClick()
     End Sub
 
+    Friend Sub Aufruf(ByVal target As Object, ByVal name As String)
+        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, Nothing)
+    End Sub
+
     Friend Function Field(ByVal target As Object, ByVal name As String) As Object
         Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
     End Function
