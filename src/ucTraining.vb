@@ -179,6 +179,7 @@ Partial Public Class ucTraining
             _daten = value
             clsHelper = New Helper(_daten, _datenVorlagen)
             LadeZyklen()
+            LadeTagebuch()
         End Set
     End Property
 #End Region
@@ -197,6 +198,7 @@ Partial Public Class ucTraining
         Dim Zyklus_ID As Integer = act_Zyklus_ID
         Dim Tag_ID As Integer = act_Tag_ID
         LadeZyklen()
+        If Not Tagebuchgeaendert Then LadeTagebuch()
         Dim z As Zyklus = Trainingszyklen.FirstOrDefault(Function(x) x.Zyklus_ID = Zyklus_ID)
         If z IsNot Nothing Then
             ZyklenBindingSource.Position = Trainingszyklen.IndexOf(z)
@@ -217,6 +219,9 @@ Partial Public Class ucTraining
     ''' </summary>
     Private Sub ZeigeZyklus(ByVal z As Zyklus)
         currentZyklus = z
+        ' The day's tabs bind to the days of this cycle.
+        TageBindingSource.DataMember = ""
+        TageBindingSource.DataSource = If(z?.Tage, New System.ComponentModel.BindingList(Of Trainingstag))
         Kalender.RemoveAllBoldedDates()
         If z Is Nothing Then
             act_Zyklus_ID = 0
@@ -269,6 +274,7 @@ Partial Public Class ucTraining
             Kalender.SetDate(tag.Datum)
             KalenderChancedDate = False
             LadeBaum()
+            LadeTagesdaten()
         End If
         MenüsAktualisieren()
         RaiseEvent Tag_Gewechselt()
@@ -370,7 +376,11 @@ Partial Public Class ucTraining
     ''' </summary>
     Private Sub MenüsAktualisieren()
         Dim Ebene As Integer = If(trvTE.SelectedNode Is Nothing, -1, trvTE.SelectedNode.Level)
+        NeuerTrRainingszyklusToolStripMenuItem.Enabled = True
         TrainingszyklusLöschenToolStripMenuItem.Enabled = currentZyklus IsNot Nothing
+        TagToolStripMenuItem.Enabled = currentZyklus IsNot Nothing
+        TrainingseinheitToolStripMenuItem.Enabled = current_Tag IsNot Nothing
+        ÜbungToolStripMenuItem2.Enabled = Ebene >= 1
         VorhandenenZyklusKopierenToolStripMenuItem.Enabled = currentZyklus IsNot Nothing
         TagEinfügenToolStripMenuItem1.Enabled = currentZyklus IsNot Nothing
         TagLöschenToolStripMenuItem1.Enabled = current_Tag IsNot Nothing
@@ -418,6 +428,9 @@ Partial Public Class ucTraining
 #Region "Menüs"
     Private Sub ucTraining_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         trvTE.ContextMenuStrip = CMenuStrip1
+        If My.Settings.Unterschriftdatei <> "" AndAlso My.Computer.FileSystem.FileExists(My.Settings.Unterschriftdatei) Then
+            picUnter.ImageLocation = My.Settings.Unterschriftdatei
+        End If
     End Sub
 
     Private Sub NeuerTrRainingszyklusToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NeuerTrRainingszyklusToolStripMenuItem.Click
@@ -548,6 +561,154 @@ Partial Public Class ucTraining
         frmAusdruck.Daten = _daten
         If current_Tag IsNot Nothing Then frmAusdruck.dtVon.Value = current_Tag.Datum
         frmAusdruck.ShowDialog()
+    End Sub
+#End Region
+
+#Region "Ernährung, Supplemente, Mental und Tagebuch"
+    Private ReadOnly Property Tagebuchdatei() As String
+        Get
+            Return Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Peak-Log\Tagebuch.rtf"
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Fills the nutrition and supplement tabs for the shown day.
+    ''' </summary>
+    Private Sub LadeTagesdaten()
+        Datenreihe = clsHelper.GetErnährungreiheProTag(act_Tag_ID)
+        ErnährungDatenBindingSource.DataSource = Datenreihe
+        LadeSupplemente()
+        btnErnaehrungSpeichern.Enabled = True
+        btnSpeichernBemerk_Supp.Enabled = True
+        btnErfolgsjounalSpeichern.Enabled = True
+    End Sub
+
+    Private Sub ErnährungSpeichern()
+        btnErnaehrungSpeichern.Focus()
+        ErnährungDatenBindingSource.EndEdit()
+        clsHelper.SpeichereErnährungsDaten(Datenreihe)
+        Datenreihe.IsDirty = False
+    End Sub
+
+    Private Sub btnErnaehrungSpeichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnErnaehrungSpeichern.Click
+        ErnährungSpeichern()
+    End Sub
+
+    Private Sub Ernaehrung_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Eiweiß_g_istTextBox.KeyDown, Eiweiß_g_kg_IstTextBox1.KeyDown, Ernährung_kcal_IstTextBox.KeyDown, Fett_g_istTextBox.KeyDown, Kategorie_istComboBox1.KeyDown, Kohlenhydrate_g_IstTextBox1.KeyDown, BemerkungTextBox1.KeyDown
+        If Control.ModifierKeys = Keys.Control And e.KeyCode = Keys.S Then ErnährungSpeichern()
+    End Sub
+
+    Private Sub TabPageErnaehrung_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles TabPageErnaehrung.Validating
+        If Datenreihe IsNot Nothing AndAlso Datenreihe.IsDirty Then ErnährungSpeichern()
+    End Sub
+
+    ''' <summary>
+    ''' Fat is what remains of the day's kcal after protein and carbohydrates; below zero the
+    ''' tab asks to adjust the macronutrients.
+    ''' </summary>
+    Private Sub Fett_g_istTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Fett_g_istTextBox.TextChanged
+        lblError.Visible = Datenreihe IsNot Nothing AndAlso Datenreihe.Fett_g_ist < 0
+    End Sub
+
+    Private Sub LadeSupplemente()
+        SupplementReihe = clsHelper.HoleSupplemente(act_Tag_ID)
+        SupplementReihe_ist = clsHelper.HoleSupplemente_ist(act_Tag_ID)
+        FülleSupplementliste(lsvSupplemente_soll, SupplementReihe)
+        FülleSupplementliste(lsvSupplemente_ist, SupplementReihe_ist)
+        btnLöscheSupplement.Enabled = False
+        btnSupplementHinzufügen.Enabled = True
+    End Sub
+
+    Private Sub FülleSupplementliste(ByVal lsv As ListView, ByVal reihe As SupplementReihe)
+        lsv.Items.Clear()
+        For Each s As Supplemente In reihe
+            Dim item As ListViewItem = lsv.Items.Add(s.Produktname)
+            item.SubItems.Add(CStr(s.Menge))
+            item.SubItems.Add(s.Einheit)
+            item.Tag = s.Supplement_ID
+        Next
+    End Sub
+
+    Private Sub cboSupplemente_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSupplemente.SelectedIndexChanged
+        If TypeOf cboSupplemente.SelectedItem Is DataRowView Then
+            lblSuppEinheit.Text = CType(cboSupplemente.SelectedItem, DataRowView)("Einheit").ToString
+        End If
+    End Sub
+
+    Private Sub btnSupplementHinzufügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSupplementHinzufügen.Click
+        If IsNumeric(txtSuppMenge.Text) AndAlso cboSupplemente.SelectedIndex >= 0 AndAlso current_Tag IsNot Nothing Then
+            Dim s As New Supplemente
+            s.Tag_ID = act_Tag_ID
+            s.Produktname = cboSupplemente.Text
+            s.Einheit = lblSuppEinheit.Text
+            s.Menge = CSng(txtSuppMenge.Text)
+            clsHelper.SpeichereSupplement(s)
+            txtSuppMenge.Text = ""
+            LadeSupplemente()
+        End If
+    End Sub
+
+    Private Sub lsvSupplemente_ist_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lsvSupplemente_ist.SelectedIndexChanged
+        btnLöscheSupplement.Enabled = lsvSupplemente_ist.SelectedItems.Count > 0
+    End Sub
+
+    Private Sub btnLöscheSupplement_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLöscheSupplement.Click
+        If lsvSupplemente_ist.SelectedItems.Count > 0 Then
+            clsHelper.LöscheSupplement(CInt(lsvSupplemente_ist.SelectedItems(0).Tag))
+            LadeSupplemente()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The supplement remark and the success journal are fields of the day, bound through
+    ''' TageBindingSource.
+    ''' </summary>
+    Private Sub TagSpeichern(ByVal btn As Button)
+        If current_Tag Is Nothing Then Exit Sub
+        btn.Focus()
+        TageBindingSource.EndEdit()
+        clsHelper.SpeichereTrainingstag(current_Tag)
+    End Sub
+
+    Private Sub btnSpeichernBemerk_Supp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSpeichernBemerk_Supp.Click
+        TagSpeichern(btnSpeichernBemerk_Supp)
+    End Sub
+
+    Private Sub btnErfolgsjounalSpeichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnErfolgsjounalSpeichern.Click
+        TagSpeichern(btnErfolgsjounalSpeichern)
+    End Sub
+
+    Private Sub Mental_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles btnErfolgsjounalSpeichern.KeyDown, Allgemeine_VerfassungNumericUpDown.KeyDown, SchlafqualitätNumericUpDown.KeyDown, EntspannungTextBox.KeyDown, NachtruheTextBox.KeyDown, BemerkungTextBox.KeyDown, Feld1TextBox.KeyDown, Feld2TextBox.KeyDown, Feld3TextBox.KeyDown, Feld4TextBox.KeyDown, Feld5TextBox.KeyDown
+        If Control.ModifierKeys = Keys.Control And e.KeyCode = Keys.S Then TagSpeichern(btnErfolgsjounalSpeichern)
+    End Sub
+
+    Private Sub LadeTagebuch()
+        If My.Computer.FileSystem.FileExists(Tagebuchdatei) Then RichTextBox1.LoadFile(Tagebuchdatei)
+        Tagebuchgeaendert = False
+    End Sub
+
+    Private Sub TagebuchSpeichern()
+        If Tagebuchgeaendert Then
+            RichTextBox1.SaveFile(Tagebuchdatei)
+            Tagebuchgeaendert = False
+        End If
+    End Sub
+
+    Private Sub RichTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RichTextBox1.TextChanged
+        Tagebuchgeaendert = True
+    End Sub
+
+    Private Sub btnTagebuchSpeichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTagebuchSpeichern.Click
+        TagebuchSpeichern()
+    End Sub
+
+    Private Sub Tagebuch_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles btnTagebuchSpeichern.KeyDown, RichTextBox1.KeyDown
+        If Control.ModifierKeys = Keys.Control And e.KeyCode = Keys.S Then TagebuchSpeichern()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        TagebuchSpeichern()
+        Process.Start(Tagebuchdatei)
     End Sub
 #End Region
 

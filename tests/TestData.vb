@@ -45,6 +45,12 @@ Friend Module TestData
         btn.PerformClick()
     End Sub
 
+    ''' <summary>Types a value and leaves the field, so its binding writes the value.</summary>
+    Friend Sub Eingabe(ByVal ctrl As Windows.Forms.Control, ByVal text As String)
+        ctrl.Text = text
+        ctrl.DataBindings(0).WriteValue()
+    End Sub
+
     Friend Sub Aufruf(ByVal target As Object, ByVal name As String)
         target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, Nothing)
     End Sub
@@ -77,6 +83,10 @@ Friend Class TrainingsDaten
             tag.Kategorie = "Training"
             tag.Tagessollzustand = "normal"
             Daten.tbl_Tage.Addtbl_TageRow(tag)
+            Dim ernährung As dsData.tbl_ErnährungRow = Daten.tbl_Ernährung.Newtbl_ErnährungRow()
+            ernährung.Gewicht = 80D
+            ernährung.Tag_ID = tag.Tag_ID
+            Daten.tbl_Ernährung.Addtbl_ErnährungRow(ernährung)
             Tage.Add(tag)
         Next
         Einheit = Daten.tbl_Trainingseinheit.Addtbl_TrainingseinheitRow(Tage(0), "Beine", "", New Date(2026, 3, 2, 9, 0, 0), 1, "")
