@@ -65,7 +65,7 @@ Namespace Microsoft.Reporting.WinForms
             layout.Controls.Add(New Label With {.Text = header, .AutoSize = True})
             For Each source As ReportDataSource In LocalReport.DataSources
                 layout.Controls.Add(New Label With {.Text = source.Name, .AutoSize = True})
-                layout.Controls.Add(New DataGridView With {.DataSource = source.Value, .ReadOnly = True, .Width = Math.Max(400, Width - 30), .Height = 250})
+                layout.Controls.Add(New DataGridView With {.DataSource = source.Value, .ReadOnly = True, .AllowUserToAddRows = False, .Width = Math.Max(400, Width - 30), .Height = 250})
             Next
             Controls.Add(layout)
         End Sub

@@ -94,12 +94,8 @@ Public Class MenuTests
 
     <Fact>
     Public Sub CopiedCycle_StartsAtTheChosenDate_AndDeletingItRemovesItsRows()
-        Dim page As New ucTraining
         Using host As New Form
-            page.Parent = host
-            page.DatasetVorlagen = vorlagen
-            page.Dataset = data.Daten
-            host.Show()
+            Dim page As ucTraining = Trainingsseite(host, data.Daten, vorlagen)
             Using frm As New frmZyklusvonVorlage
                 frm.Daten = data.Daten
                 frm.DatenVorlagen = vorlagen
@@ -129,12 +125,8 @@ Public Class MenuTests
     <Fact>
     Public Sub Search_FindsARemark_AndTheTrainingPageLandsOnItsDay()
         data.Tage(1).Bemerkung = "Wettkampf gewonnen"
-        Dim page As New ucTraining
         Using host As New Form
-            page.Parent = host
-            page.DatasetVorlagen = vorlagen
-            page.Dataset = data.Daten
-            host.Show()
+            Dim page As ucTraining = Trainingsseite(host, data.Daten, vorlagen)
             Using frm As New frmSuche
                 frm.Übungsdaten = data.Daten
                 frm.Show()

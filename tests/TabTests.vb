@@ -6,17 +6,13 @@ Public Class TabTests
     Implements IDisposable
 
     Private ReadOnly host As New Form
-    Private ReadOnly page As New ucTraining
+    Private ReadOnly page As ucTraining
     Private ReadOnly data As New TrainingsDaten
 
     Public Sub New()
         Dim vorlagen As New dsVorlagen
         vorlagen.Supplemente.AddSupplementeRow("Zink", "mg")
-        page.Parent = host
-        page.Dock = DockStyle.Fill
-        page.DatasetVorlagen = vorlagen
-        page.Dataset = data.Daten
-        host.Show()
+        page = Trainingsseite(host, data.Daten, vorlagen)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -51,6 +51,17 @@ Friend Module TestData
         ctrl.DataBindings(0).WriteValue()
     End Sub
 
+    ''' <summary>Joins the training page as MainForm does, templates first, then the data, on a shown form.</summary>
+    Friend Function Trainingsseite(ByVal host As Windows.Forms.Form, ByVal daten As dsData, ByVal vorlagen As dsVorlagen) As ucTraining
+        Dim page As New ucTraining
+        page.Parent = host
+        page.Dock = Windows.Forms.DockStyle.Fill
+        page.DatasetVorlagen = vorlagen
+        page.Dataset = daten
+        host.Show()
+        Return page
+    End Function
+
     Friend Sub Aufruf(ByVal target As Object, ByVal name As String)
         target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, Nothing)
     End Sub

@@ -5,15 +5,11 @@ Public Class TrainingTests
     Implements IDisposable
 
     Private ReadOnly host As New Form
-    Private ReadOnly page As New ucTraining
+    Private ReadOnly page As ucTraining
     Private ReadOnly data As New TrainingsDaten
 
     Public Sub New()
-        page.Parent = host
-        page.Dock = DockStyle.Fill
-        page.DatasetVorlagen = New dsVorlagen
-        page.Dataset = data.Daten
-        host.Show()
+        page = Trainingsseite(host, data.Daten, New dsVorlagen)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
