@@ -37,9 +37,6 @@ Partial Public Class ucVorbereitung
         ' bind  kategorieBindSource
         KategorieBindingSource.DataSource = _data.ÜbungsKat
 
-        'bind einheitenBindingSource
-        EinheitenBindingSource.DataSource = _data.Einheiten
-
         LoadEinheiten()
         Load_TETree()
         LoadSupplemente()

@@ -60,9 +60,9 @@ Partial Public Class ucVorbereitung
             Dim DropTarget As TreeView = CType(sender, TreeView)
             Dim DropNode As TreeNode = CType(e.Data.GetData("System.Windows.Forms.TreeNode"), TreeNode)
             Dim TargetNode As TreeNode = DropTarget.SelectedNode
-            ' A reorder needs the target to be a child node under a unit. A drop on a top-level
-            ' node or on empty space just ends the drag.
-            If TargetNode Is Nothing OrElse TargetNode.Parent Is Nothing Then
+            ' A reorder needs the target to be a child node under the dragged node's unit. A drop on
+            ' a top-level node, on another unit's exercise or on empty space just ends the drag.
+            If TargetNode Is Nothing OrElse TargetNode.Parent Is Nothing OrElse TargetNode.Parent IsNot DropNode.Parent Then
                 dragnode = False
                 Exit Sub
             End If
@@ -187,7 +187,7 @@ Partial Public Class ucVorbereitung
         Try
             ' Target is the chosen file's name placed under Documents\Peak-Log. For example,
             ' C:\Bilder\sig.png becomes <Documents>\Peak-Log\sig.png.
-            Dim myunterschrift = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Peak-Log\" + ofdUnterschrift.FileName.Substring(ofdUnterschrift.FileName.LastIndexOf("\") + 1, ofdUnterschrift.FileName.Length - ofdUnterschrift.FileName.LastIndexOf("\") - 1)
+            Dim myunterschrift = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Peak-Log", System.IO.Path.GetFileName(ofdUnterschrift.FileName))
             ' The setting is updated before the file is written, so it holds this path even if the
             ' save below is declined or throws.
             My.Settings.Unterschriftdatei = myunterschrift

@@ -62,6 +62,10 @@ Public Class MainFormTests
             anmeldung.PasswordTextBox.Text = "geheim1"
             anmeldung.OK.PerformClick()
             Assert.Equal(DialogResult.OK, anmeldung.DialogResult)
+
+            kennwort.txtKennwort.Text = ""
+            kennwort.OK.PerformClick()
+            Assert.Equal("", Settings.Kennwort)
         End Using
         Settings.Kennwort = ""
     End Sub

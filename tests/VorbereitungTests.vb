@@ -89,6 +89,55 @@ Public Class VorbereitungTests
     End Sub
 
     <Fact>
+    Public Sub Page_LoadsAgainWithSeveralUnits()
+        vorlagen.Einheiten.AddEinheitenRow("kg")
+        vorlagen.Einheiten.AddEinheitenRow("Wdh")
+        Using other As New Form, seite As New ucVorbereitung
+            seite.Parent = other
+            seite.Dataset = vorlagen
+            other.Show()
+            Assert.Equal(2, seite.lsbEinheiten.Items.Count)
+            Assert.Equal(2, seite.cboEinheiten.Items.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KindColours_AreShownAfterTheSettingsWereSavedAndReloaded()
+        Settings.Save()
+        Settings.Reload()
+        vorlagen.Übungen.AddÜbungenRow("Kniebeuge", "Kraft", "kg")
+        page.chkShowColors.Checked = True
+        Assert.Equal(Drawing.Color.LightSalmon.ToArgb(), page.lsvÜbungen.Items(0).BackColor.ToArgb())
+        page.chkShowColors.Checked = False
+        Assert.NotEqual(Drawing.Color.LightSalmon.ToArgb(), page.lsvÜbungen.Items(0).BackColor.ToArgb())
+    End Sub
+
+    Private Sub Ziehe(ByVal node As TreeNode, ByVal ziel As TreeNode)
+        page.GetType().GetField("dragnode", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(page, True)
+        page.trvTE.SelectedNode = ziel
+        Dim args As New DragEventArgs(New DataObject("System.Windows.Forms.TreeNode", node), 0, 0, 0, DragDropEffects.Move, DragDropEffects.Move)
+        page.GetType().GetMethod("trvTE_DragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page, {page.trvTE, args})
+    End Sub
+
+    <Fact>
+    Public Sub DraggingAnExercise_ReordersItsOwnTemplate_ButNotAnother()
+        Dim a As dsVorlagen.TrainingseinheitenRow = vorlagen.Trainingseinheiten.AddTrainingseinheitenRow("A", "", "")
+        Dim b As dsVorlagen.TrainingseinheitenRow = vorlagen.Trainingseinheiten.AddTrainingseinheitenRow("B", "", "")
+        vorlagen.TE_Übungen.AddTE_ÜbungenRow("Bankdrücken", "Kraft", "kg", a, 0)
+        vorlagen.TE_Übungen.AddTE_ÜbungenRow("Kniebeugen", "Kraft", "kg", b, 0)
+        vorlagen.TE_Übungen.AddTE_ÜbungenRow("Laufen", "Ausdauer", "km", b, 1)
+        page.Dataset = vorlagen
+        Dim namenB = Function() page.trvTE.Nodes(1).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray()
+
+        Ziehe(page.trvTE.Nodes(0).Nodes(0), page.trvTE.Nodes(1).Nodes(1))
+        Assert.Equal({"Kniebeugen", "Laufen"}, namenB())
+        Assert.Single(page.trvTE.Nodes(0).Nodes)
+
+        Ziehe(page.trvTE.Nodes(1).Nodes(1), page.trvTE.Nodes(1).Nodes(0))
+        Assert.Equal({"Laufen", "Kniebeugen"}, namenB())
+    End Sub
+
+    <Fact>
     Public Sub Supplement_IsAddedAndDeleted()
         page.txtSupplementname.Text = "Zink"
         page.txtSupplementEinheit.Text = "mg"

@@ -198,52 +198,40 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("LightSalmon")>  _
-        Public Property ColorKraft() As Global.System.Drawing.Color
+        Public ReadOnly Property ColorKraft() As Global.System.Drawing.Color
             Get
                 Return CType(Me("ColorKraft"), Global.System.Drawing.Color)
             End Get
-            Set
-                Me("ColorKraft") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("Khaki")>  _
-        Public Property ColorKraftAusdauer() As Global.System.Drawing.Color
+        Public ReadOnly Property ColorKraftAusdauer() As Global.System.Drawing.Color
             Get
                 Return CType(Me("ColorKraftAusdauer"), Global.System.Drawing.Color)
             End Get
-            Set
-                Me("ColorKraftAusdauer") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("LightGreen")>  _
-        Public Property ColorAusdauer() As Global.System.Drawing.Color
+        Public ReadOnly Property ColorAusdauer() As Global.System.Drawing.Color
             Get
                 Return CType(Me("ColorAusdauer"), Global.System.Drawing.Color)
             End Get
-            Set
-                Me("ColorAusdauer") = value
-            End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("LightBlue")>  _
-        Public Property ColorSonstige() As Global.System.Drawing.Color
+        Public ReadOnly Property ColorSonstige() As Global.System.Drawing.Color
             Get
                 Return CType(Me("ColorSonstige"), Global.System.Drawing.Color)
             End Get
-            Set
-                Me("ColorSonstige") = value
-            End Set
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
