@@ -395,6 +395,12 @@ Public Class Helper
                     If Not _row.IsÜbungsnameNull Then
                         .Übungsname = _row.Übungsname
                     End If
+                    If Not _row.IsDauer_istNull Then
+                        .Dauer_ist = _row.Dauer_ist
+                    End If
+                    If Not _row.IsDauer_sollNull Then
+                        .Dauer_soll = _row.Dauer_soll
+                    End If
                     If Not _row.IsposNull Then
                         .pos = _row.pos
                     End If

@@ -20,6 +20,8 @@ Public Class MainForm
         If My.Settings.rememberSettings Then My.Settings.screenpos = Me.Location
         My.Settings.Save()
         SaveData()
+        ' The data is saved: a failed validation of a bound field must not keep the window open.
+        e.Cancel = False
     End Sub
 
     Private Function loadXML() As Boolean
@@ -211,9 +213,13 @@ Public Class MainForm
     End Sub
 
     Private Sub DasPeakPrinzipImInternetToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DasPeakPrinzipImInternetToolStripMenuItem.Click
-        Dim p As New Process
-        p.StartInfo.FileName = "http:\\www.trainingsmethode.example"
-        p.Start()
+        Try
+            Dim p As New Process
+            p.StartInfo.FileName = "http:\\www.trainingsmethode.example"
+            p.Start()
+        Catch ex As Exception
+            MessageBox.Show("Die Internetseite konnte nicht geöffnet werden." + vbCrLf + " Kontrollieren Sie ob ein Browser installiert ist!", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Try
     End Sub
 
     Private Sub DruckenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DruckenToolStripMenuItem.Click

@@ -36,7 +36,6 @@ Public Class ReportHelper
         Dim EmpfindungenString As String = ""
         Dim String_select As String, VonDatumString As String, BisdatumString As String
         Dim gewählte_Daten As DataRow()
-        Dim Ernährungsstring As String = ""
 
         ' DataTable.Select expects date literals as #month/day/year# whatever the current culture,
         ' so the date is built from its parts instead of ToString. Both bounds are inclusive, so 1
@@ -133,8 +132,6 @@ Public Class ReportHelper
 
             'empfindungsstring reinschmeissen
             UebersichtsjournalRow.Trainingseinheiten = EmpfindungenString
-            'Ernährungsstring reinschmeißen
-            UebersichtsjournalRow.Ernaehrung = Ernährungsstring
 
             'TAGESBEMERKUNG
             If Not TagRow.IsBemerkungNull Then

@@ -69,7 +69,7 @@ Partial Public Class frmNeuerZyklus
                     Dim anzahlTage As Integer = CInt(numAnzahl.Value)
                     Dim row As DataRow
 
-                    If CheckDatum(datum, CInt(anzahlTage * numAnzahl.Value)) = True Then
+                    If CheckDatum(datum, CInt(anzahlTage * numWiederholungen.Value)) = True Then
                         ' Tabelle Zyklen füllen - mit Rückgabewert
                         row = _daten.tbl_Zyklen.NewRow
                         row("Zyklusname") = txtZykusname.Text.ToString

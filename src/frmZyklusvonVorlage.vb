@@ -62,14 +62,15 @@ Public Class frmZyklusvonVorlage
 
     Private Sub btnÜbernehmen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnÜbernehmen.Click
         Dim rows As DataRow()
+        ' With no cycle chosen there is nothing to copy.
+        If lsbZyklen.SelectedValue Is Nothing Then Exit Sub
 
         '-- Kontrolle ob im anzugebenden Zeitraum bereits ein Zyklus liegt!
         rows = _daten.tbl_Tage.Select("Zyklus_ID=" & lsbZyklen.SelectedValue)
 
-        ' GetUpperBound(0) is the row count minus one. For example, 7 day rows give 6, so
-        ' CheckDatum compares the start date and the next 5 days. With no rows it gets -1, checks
-        ' nothing and reports no overlap.
-        If CheckDatum(Kalender1.SelectionStart, rows.GetUpperBound(0)) = False Then
+        ' Every day of the copy is checked: 7 day rows compare the start date and the next 6 days.
+        ' With no rows nothing is checked and no overlap is reported.
+        If CheckDatum(Kalender1.SelectionStart, rows.Length) = False Then
 
             ' checkFields returns True on error. It also runs when values are taken over, so the
             ' copied name, remark and weight must pass the same checks.

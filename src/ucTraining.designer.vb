@@ -363,6 +363,7 @@ Partial Class ucTraining
         '
         Me.MenuStrip1.BackColor = System.Drawing.SystemColors.MenuBar
         Me.MenuStrip1.Dock = System.Windows.Forms.DockStyle.None
+        Me.MenuStrip1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.TagToolStripMenuItem, Me.TrainingseinheitToolStripMenuItem, Me.ÜbungToolStripMenuItem2, Me.ToolStripMenuItem8})
         Me.MenuStrip1.Location = New System.Drawing.Point(3, 0)
         Me.MenuStrip1.Name = "MenuStrip1"

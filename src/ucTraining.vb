@@ -219,7 +219,9 @@ Partial Public Class ucTraining
     ''' </summary>
     Private Sub ZeigeZyklus(ByVal z As Zyklus)
         currentZyklus = z
-        ' The day's tabs bind to the days of this cycle.
+        ' The day's tabs bind to the days of this cycle; the position goes back to the first day
+        ' first, since the new cycle may have fewer days than the position of the shown one.
+        TageBindingSource.Position = 0
         TageBindingSource.DataMember = ""
         TageBindingSource.DataSource = If(z?.Tage, New System.ComponentModel.BindingList(Of Trainingstag))
         Kalender.RemoveAllBoldedDates()
@@ -505,7 +507,7 @@ Partial Public Class ucTraining
     End Sub
 
     ''' <summary>
-    ''' A new exercise goes in after the unit's last one.
+    ''' A new exercise goes in after the unit's last one, at the next free position.
     ''' </summary>
     Private Sub ÜbungEinfügen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÜbungEinfügenToolStripMenuItem1.Click, ToolStripMenuItem6.Click
         Dim teNode As TreeNode = If(currentnode.Level = 2, currentnode.Parent, currentnode)
@@ -514,7 +516,7 @@ Partial Public Class ucTraining
             frm.DatenVorlagen = _datenVorlagen
             frm.Trainingseinheit_ID = act_TE_ID
             frm.Zyklus_ID = act_Zyklus_ID
-            frm.Übungsposition = teNode.Nodes.Count + 1
+            frm.Übungsposition = teNode.Nodes.Cast(Of TreeNode)().Select(Function(n) CType(n.Tag, BaseÜbung).pos + 1).DefaultIfEmpty(0).Max()
             If frm.ShowDialog() = DialogResult.OK Then NeuLaden()
         End Using
     End Sub
@@ -584,8 +586,8 @@ Partial Public Class ucTraining
     End Sub
 
     Private Sub ErnährungSpeichern()
+        ' Leaving the field writes the typed value; the binding keeps refreshing the computed fields.
         btnErnaehrungSpeichern.Focus()
-        ErnährungDatenBindingSource.EndEdit()
         clsHelper.SpeichereErnährungsDaten(Datenreihe)
         Datenreihe.IsDirty = False
     End Sub
@@ -641,7 +643,12 @@ Partial Public Class ucTraining
             s.Tag_ID = act_Tag_ID
             s.Produktname = cboSupplemente.Text
             s.Einheit = lblSuppEinheit.Text
-            s.Menge = CSng(txtSuppMenge.Text)
+            Try
+                s.Menge = CSng(txtSuppMenge.Text)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Datenfehler", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
+            End Try
             clsHelper.SpeichereSupplement(s)
             txtSuppMenge.Text = ""
             LadeSupplemente()
@@ -702,13 +709,17 @@ Partial Public Class ucTraining
         TagebuchSpeichern()
     End Sub
 
-    Private Sub Tagebuch_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles btnTagebuchSpeichern.KeyDown, RichTextBox1.KeyDown
+    Private Sub Tagebuch_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles btnTagebuchSpeichern.KeyDown, RichTextBox1.KeyDown, btnaktiverTag.KeyDown
         If Control.ModifierKeys = Keys.Control And e.KeyCode = Keys.S Then TagebuchSpeichern()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         TagebuchSpeichern()
-        Process.Start(Tagebuchdatei)
+        Try
+            Process.Start(Tagebuchdatei)
+        Catch ex As Exception
+            MessageBox.Show("Das Tagebuch konnte nicht geöffnet werden." + vbCrLf + " Kontrollieren Sie ob ein Programm für RTF-Dateien installiert ist!", "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Try
     End Sub
 #End Region
 

@@ -42,6 +42,15 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub Closing_InTrainingMode_EndsTheProgram_WithTheRestingPulseUnmeasured()
+        Dim data As New TrainingsDaten
+        Dim form As New MainForm
+        form.Show()
+        form.Close()
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub Password_FromFrmKennwort_IsAcceptedByTheLogin_AWrongOneRefused()
         Using kennwort As New frmKennwort, anmeldung As New frmAnmeldung
             kennwort.Show()

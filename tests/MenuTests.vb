@@ -123,6 +123,19 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub CopyWithNoCycleChosen_DoesNothing()
+        Using frm As New frmZyklusvonVorlage
+            frm.Daten = data.Daten
+            frm.DatenVorlagen = vorlagen
+            frm.Show()
+            frm.lsbZyklen.SelectedIndex = -1
+            frm.btnÜbernehmen.PerformClick()
+            Assert.Equal(DialogResult.None, frm.DialogResult)
+        End Using
+        Assert.Equal(1, data.Daten.tbl_Zyklen.Count)
+    End Sub
+
+    <Fact>
     Public Sub Search_FindsARemark_AndTheTrainingPageLandsOnItsDay()
         data.Tage(1).Bemerkung = "Wettkampf gewonnen"
         Using host As New Form

@@ -17,11 +17,13 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub Uebersichtsjournal_HasOneRowPerDay_BoundsInclusive()
+    Public Sub Uebersichtsjournal_HasOneRowPerDay_BoundsInclusive_WithTheNutritionCategory()
+        data.Daten.tbl_Ernährung(0).Kategorie_soll = "Aufbau"
         Dim rows = report.DruckeUebersichtsjournal(Montag, Montag.AddDays(1)).tbl_Uebersichtsjournal
         Assert.Equal(2, rows.Count)
         Assert.StartsWith("Mo ", rows(0).Tag)
         Assert.StartsWith("Beine", rows(0).Trainingseinheiten)
+        Assert.Equal("Aufbau", rows(0).Ernaehrung)
         Assert.Equal(0, report.DruckeUebersichtsjournal(Montag.AddDays(10), Montag.AddDays(12)).tbl_Uebersichtsjournal.Count)
     End Sub
 

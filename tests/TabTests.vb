@@ -29,6 +29,10 @@ Public Class TabTests
         Eingabe(page.Ernährung_kcal_IstTextBox, "2500")
         Assert.False(page.lblError.Visible)
         Klick(page.btnErnaehrungSpeichern)
+        Eingabe(page.Ernährung_kcal_IstTextBox, "1000")
+        Assert.True(page.lblError.Visible)
+        Eingabe(page.Ernährung_kcal_IstTextBox, "2500")
+        Klick(page.btnErnaehrungSpeichern)
 
         Dim row As dsData.tbl_ErnährungRow = data.Gelesen().tbl_Ernährung.Select("Tag_ID=" & data.Tage(0).Tag_ID)(0)
         Assert.Equal(2500D, row.Ernährung_kcal_ist)

@@ -71,6 +71,22 @@ Public Class TrainingTests
         Assert.Equal("8", file.Kraft(0).Wh_ist)
         Assert.Equal("25", file.Ausdauer(0).Dauer_ist)
         Assert.Equal("15", file.Sonstige(0).Dauer_ist)
+        Assert.Equal("10", file.Sonstige(0).Dauer_soll)
+    End Sub
+
+    <Fact>
+    Public Sub SwitchingToACycleWithFewerDays_ShowsItsDay()
+        Dim zyklus As dsData.tbl_ZyklenRow = data.Daten.tbl_Zyklen.Addtbl_ZyklenRow("Test", 80D, "")
+        Dim tag As dsData.tbl_TageRow = data.Daten.tbl_Tage.Newtbl_TageRow()
+        tag.Datum = New Date(2026, 4, 1)
+        tag.Uhrzeit_d_Messung = tag.Datum
+        tag.Zyklus_ID = zyklus.Zyklus_ID
+        data.Daten.tbl_Tage.Addtbl_TageRow(tag)
+        Aufruf(page, "NeuLaden")
+        page.Kalender.SetDate(New Date(2026, 3, 4))
+        page.TabControl1.SelectedTab = page.TabPageSupplemente
+        page.cboZyklen.SelectedIndex = 1
+        Assert.Equal("Mittwoch, " & tag.Datum.ToShortDateString, page.lblAktuellerTag.Text)
     End Sub
 
     Private Function Gewichte() As Decimal()
