@@ -36,6 +36,7 @@ Public Class ReportHelper
         Dim EmpfindungenString As String = ""
         Dim String_select As String, VonDatumString As String, BisdatumString As String
         Dim gewählte_Daten As DataRow()
+        Dim Ernährungsstring As String = ""
 
         ' DataTable.Select expects date literals as #month/day/year# whatever the current culture,
         ' so the date is built from its parts instead of ToString. Both bounds are inclusive, so 1
@@ -50,6 +51,7 @@ Public Class ReportHelper
         For i As Integer = 0 To gewählte_Daten.Length - 1
             ' Reset per day so that unit names never carry over to the next day.
             EmpfindungenString = ""
+            Ernährungsstring = ""
             TagRow = CType(gewählte_Daten(i), dsData.tbl_TageRow)
             UebersichtsjournalRow = CType(Daten.tbl_Uebersichtsjournal.NewRow, dsPrint.tbl_UebersichtsjournalRow)
 
@@ -111,7 +113,7 @@ Public Class ReportHelper
                 Dim ErnährungsplanRow As dsData.tbl_ErnährungRow
                 ErnährungsplanRow = CType(Ernährungsplaene(j), dsData.tbl_ErnährungRow)
                 If Not ErnährungsplanRow.IsKategorie_sollNull Then
-                    UebersichtsjournalRow.Ernaehrung = ErnährungsplanRow.Kategorie_soll
+                    Ernährungsstring = ErnährungsplanRow.Kategorie_soll
                 End If
                 If Not ErnährungsplanRow.IsFett_g_sollNull Then
                     UebersichtsjournalRow.Fett = CStr(ErnährungsplanRow.Fett_g_soll)
@@ -132,6 +134,8 @@ Public Class ReportHelper
 
             'empfindungsstring reinschmeissen
             UebersichtsjournalRow.Trainingseinheiten = EmpfindungenString
+            'Ernährungsstring reinschmeißen
+            UebersichtsjournalRow.Ernaehrung = Ernährungsstring
 
             'TAGESBEMERKUNG
             If Not TagRow.IsBemerkungNull Then
@@ -163,15 +167,14 @@ Public Class ReportHelper
         VonDatumString = "#" & vonDatum.Month & "/" & vonDatum.Day & "/" & vonDatum.Year & "#"
         BisdatumString = "#" & bisDatum.Month & "/" & bisDatum.Day & "/" & bisDatum.Year & "#"
         String_select = VonDatumString & " and Datum <= " & BisdatumString
-        gewählteZyklen = _daten.tbl_Tage.Select("Datum >=" & String_select)
+        gewählteZyklen = _daten.tbl_Tage.Select("Datum >=" & String_select, "Datum asc")
 
         'geht Zyklusweise durch
         For i As Integer = 0 To gewählteZyklen.Length - 1
             TagRow = CType(gewählteZyklen(i), dsData.tbl_TageRow)
 
-            ' A new period row starts only when the cycle differs from the previous day's. Days of
-            ' one cycle must therefore come together in the selection, or the same cycle is
-            ' printed once for each run.
+            ' A new period row starts only when the cycle differs from the previous day's. The
+            ' days are sorted by date, so the days of one cycle come together.
             Dim today_ZyklusID As Integer = TagRow.Zyklus_ID
 
             'Hier wird geprüft ob der Tag im selben Zyklus ist, wie der vorherige
@@ -313,7 +316,9 @@ Public Class ReportHelper
         'Bemerkung
         If Not lastZyklusID = -1 Then
             BemerkungRow = CType(Daten.tbl_Bemerkung.NewRow, dsPrint.tbl_BemerkungRow)
-            BemerkungRow.Bemerkung = _daten.tbl_Zyklen.FindByZyklus_ID(lastZyklusID).Bemerkung
+            If Not _daten.tbl_Zyklen.FindByZyklus_ID(lastZyklusID).IsBemerkungNull Then
+                BemerkungRow.Bemerkung = _daten.tbl_Zyklen.FindByZyklus_ID(lastZyklusID).Bemerkung
+            End If
             Daten.tbl_Bemerkung.Rows.Add(BemerkungRow)
 
         End If
@@ -524,7 +529,9 @@ Public Class ReportHelper
         If Not TagZyklus_ID = -1 Then
             'Bemerkung des Zyklus, zu dem der Tag gehört
             BemerkungRow_dsPrint = CType(Daten.tbl_Bemerkung.NewRow, dsPrint.tbl_BemerkungRow)
-            BemerkungRow_dsPrint.Bemerkung = CType(_daten.tbl_Zyklen.FindByZyklus_ID(TagZyklus_ID).Bemerkung, String)
+            If Not _daten.tbl_Zyklen.FindByZyklus_ID(TagZyklus_ID).IsBemerkungNull Then
+                BemerkungRow_dsPrint.Bemerkung = CType(_daten.tbl_Zyklen.FindByZyklus_ID(TagZyklus_ID).Bemerkung, String)
+            End If
             Daten.tbl_Bemerkung.Rows.Add(BemerkungRow_dsPrint)
         End If
 
@@ -586,13 +593,17 @@ Public Class ReportHelper
                 End If
 
                 ' 4.1 kcal per gram of carbohydrate. For example, 300 g gives 1230 kcal.
-                ErnähungsplanRow.Kohlenhydrate_in_kcal = Convert.ToDouble(ErnährungsplanRow.Kohlenhydrate_g_soll) * 4.1
+                If Not ErnährungsplanRow.IsKohlenhydrate_g_sollNull Then
+                    ErnähungsplanRow.Kohlenhydrate_in_kcal = Convert.ToDouble(ErnährungsplanRow.Kohlenhydrate_g_soll) * 4.1
+                End If
 
                 If Not ErnährungsplanRow.IsKategorie_sollNull Then
                     ErnähungsplanRow.Ernaeherungskategorie = ErnährungsplanRow.Kategorie_soll
                 End If
                 'Eiweiß
-                ErnähungsplanRow.Eiweiß_in_g = ErnährungsplanRow.Eiweiß_g_kg_soll * ZyklusRow("Gewicht")
+                If Not ErnährungsplanRow.IsEiweiß_g_kg_sollNull AndAlso Not IsDBNull(ZyklusRow("Gewicht")) Then
+                    ErnähungsplanRow.Eiweiß_in_g = ErnährungsplanRow.Eiweiß_g_kg_soll * ZyklusRow("Gewicht")
+                End If
 
                 If Not ErnährungsplanRow.IsErnährung_kcal_sollNull Then
                     ErnähungsplanRow.Ernaehrung = ErnährungsplanRow.Ernährung_kcal_soll
@@ -600,15 +611,19 @@ Public Class ReportHelper
 
 
                 'kcal eiweiß
-                ErnähungsplanRow.Eiweiß_in_kcal = CDbl(ErnähungsplanRow.Eiweiß_in_g) * 4.1
+                If Not ErnährungsplanRow.IsEiweiß_g_kg_sollNull AndAlso Not IsDBNull(ZyklusRow("Gewicht")) Then
+                    ErnähungsplanRow.Eiweiß_in_kcal = CDbl(ErnähungsplanRow.Eiweiß_in_g) * 4.1
+                End If
 
                 ' Fat gets whatever is left of the day's calorie target after protein and
                 ' carbohydrate. For example, 2500 - 656 - 1230 = 614 kcal.
-                ErnähungsplanRow.Fett_in_kcal = CDbl(ErnähungsplanRow.Ernaehrung) - CDbl(ErnähungsplanRow.Eiweiß_in_kcal) - CDbl(ErnähungsplanRow.Kohlenhydrate_in_kcal)
+                If Not ErnährungsplanRow.IsErnährung_kcal_sollNull AndAlso Not ErnährungsplanRow.IsKohlenhydrate_g_sollNull AndAlso Not ErnährungsplanRow.IsEiweiß_g_kg_sollNull AndAlso Not IsDBNull(ZyklusRow("Gewicht")) Then
+                    ErnähungsplanRow.Fett_in_kcal = CDbl(ErnähungsplanRow.Ernaehrung) - CDbl(ErnähungsplanRow.Eiweiß_in_kcal) - CDbl(ErnähungsplanRow.Kohlenhydrate_in_kcal)
 
-                ' 9.3 kcal per gram of fat, rounded to two places. For example, 614 / 9.3 = 66.02
-                ' g.
-                ErnähungsplanRow.Fett_in_g = Math.Round(CDbl(ErnähungsplanRow.Fett_in_kcal) / 9.3, 2)
+                    ' 9.3 kcal per gram of fat, rounded to two places. For example, 614 / 9.3 = 66.02
+                    ' g.
+                    ErnähungsplanRow.Fett_in_g = Math.Round(CDbl(ErnähungsplanRow.Fett_in_kcal) / 9.3, 2)
+                End If
 
                 If Not ErnährungsplanRow.IsEiweiß_g_kg_sollNull Then
                     ErnähungsplanRow.Eiweiß_in_g_KG = ErnährungsplanRow.Eiweiß_g_kg_soll
