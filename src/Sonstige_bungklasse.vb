@@ -65,11 +65,13 @@ Public Class SonstigeÜbung
     Public Sub CancelEdit() Implements System.ComponentModel.IEditableObject.CancelEdit
         ' Values go straight back into the fields, so CheckText and DataStateChanged do not run on
         ' cancel.
-        mEdit = False
-        Me._ID = Me.old_ID
-        Me._Dauer_soll = Me.old_Dauer_soll
-        Me._Dauer_ist = Me.old_Dauer_ist
-        Me._TE_ID = old_TE_ID
+        If mEdit Then
+            mEdit = False
+            Me._ID = Me.old_ID
+            Me._Dauer_soll = Me.old_Dauer_soll
+            Me._Dauer_ist = Me.old_Dauer_ist
+            Me._TE_ID = old_TE_ID
+        End If
 
         ' After the first CancelEdit or EndEdit the object is never treated as new again.
         If mIsNew Then mIsNew = False
