@@ -463,10 +463,11 @@ Public Class Trainingstag
             Return CStr(_Nachtruhe)
         End Get
         Set(ByVal Value As String)
-            ' The text is converted with CDec before any check, so text that is not a number,
-            ' including an empty string, throws instead of being rejected. Conversion follows the
-            ' current culture, so "7,5" under German settings is 7.5.
-            Dim erg As Boolean = CheckDec(CDec(Value), 24, 0, "Nachtruhe")
+            ' The text is parsed before any check, so text that is not a number, including an
+            ' empty string, is rejected. Conversion follows the current culture, so "7,5" under
+            ' German settings is 7.5.
+            Dim wert As Decimal
+            Dim erg As Boolean = Decimal.TryParse(Value, Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, wert) AndAlso CheckDec(wert, 24, 0, "Nachtruhe")
             If erg Then
                 ' The accepted range is 0 to 24, and the value is stored as Single.
                 If CDbl(Value) <> _Nachtruhe Then
