@@ -26,7 +26,8 @@ Public Class AusdauerÜbung
 
 
     ''' <summary>
-    ''' Fields are restored directly, bypassing the setters. No PropertyChanged is raised and
+    ''' Fields are restored directly, bypassing the setters, except the base-class Bemerkung property,
+    ''' which is restored through its setter. For the other fields no PropertyChanged is raised and
     ''' EntityState is not reset. Base-class fields such as Übungsname and pos are not part of the
     ''' snapshot.
     ''' </summary>
@@ -39,8 +40,8 @@ Public Class AusdauerÜbung
         _Dauer_ist = old_Dauer_ist
         _Leistung_soll = old_Leistung_soll
         _Leistung_ist = old_Leistung_ist
-        ' _Bemerkung is this class's own field, separate from the base class's Bemerkung property.
-        _Bemerkung = _oldBemerkung
+        ' The remark lives in the base class's Bemerkung property, not in this class's _Bemerkung field.
+        Bemerkung = _oldBemerkung
         If mIsNew Then mIsNew = False
     End Sub
 
@@ -55,7 +56,7 @@ Public Class AusdauerÜbung
             old_Dauer_ist = _Dauer_ist
             old_Leistung_soll = _Leistung_soll
             old_Leistung_ist = _Leistung_ist
-            _oldBemerkung = _Bemerkung
+            _oldBemerkung = Bemerkung
         End If
 
     End Sub
