@@ -30,6 +30,9 @@ Public Class frmAusdruck
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         ' Removes the previous preview, so at most one report viewer sits in the panel.
+        For i As Integer = Me.pnlReport.Controls.Count - 1 To 0 Step -1
+            Me.pnlReport.Controls(i).Dispose()
+        Next
         Me.pnlReport.Controls.Clear()
         ' Each case text must match an entry in the designer's item list exactly, including the
         ' spelling "Übersichtsjounal". With nothing selected, no case matches and the panel stays
