@@ -49,8 +49,8 @@ Public Class frmNeueTE
     End Sub
 
     Private Sub txtTEName_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTEName.TextChanged
-        ' An error is set from 30 characters on. Any set error blocks saving in Button1_Click.
-        If txtTEName.TextLength > 29 Then
+        ' An error is set from 31 characters on. Any set error blocks saving in Button1_Click.
+        If txtTEName.TextLength > 30 Then
             ErrorProvider1.SetError(txtTEName, "Maximal 30 Zeichen zulässig")
         Else
             ErrorProvider1.SetError(txtTEName, "")
@@ -59,8 +59,8 @@ Public Class frmNeueTE
     End Sub
 
     Private Sub txtTEBemerkung_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTEBemerkung.TextChanged
-        ' MaxLength allows 500 characters, but saving is blocked from 100 on.
-        If txtTEBemerkung.TextLength > 99 Then
+        ' MaxLength allows 500 characters, but saving is blocked from 101 on.
+        If txtTEBemerkung.TextLength > 100 Then
             ErrorProvider1.SetError(txtTEBemerkung, "Maximal 100 Zeichen zulässig")
         Else
             ErrorProvider1.SetError(txtTEBemerkung, "")
