@@ -451,11 +451,13 @@ Partial Public Class frmNeuerZyklus
         lblGesamt_Eiweiß.Text = Math.Round((EiweißGesamt * Gewicht_Sportler), 2)
         lblGesamt_KH.Text = Math.Round(KhGesamt, 2)
         ' Averages are taken per listed day. i is zero only when daten is empty, and then the
-        ' Decimal division throws.
-        KalorienGesamt = Math.Round((KalorienGesamt / i), 2)
-        FettGesamt = Math.Round((FettGesamt / i), 2)
-        EiweißGesamt = Math.Round((EiweißGesamt / i), 2)
-        KhGesamt = Math.Round((KhGesamt / i), 2)
+        ' averages stay 0.
+        If i > 0 Then
+            KalorienGesamt = Math.Round((KalorienGesamt / i), 2)
+            FettGesamt = Math.Round((FettGesamt / i), 2)
+            EiweißGesamt = Math.Round((EiweißGesamt / i), 2)
+            KhGesamt = Math.Round((KhGesamt / i), 2)
+        End If
         lblDurchschnitt_Ernährung.Text = KalorienGesamt
         lblDurchschnitt_Fett.Text = FettGesamt
         lblDurchschnitt_Eiweiß.Text = EiweißGesamt
