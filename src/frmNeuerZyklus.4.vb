@@ -14,6 +14,7 @@ Partial Public Class frmNeuerZyklus
             Dim pt As Point = New Point(e.X, e.Y)
             Dim dropPt As Point = treeView.PointToClient(pt)
             Dim dropTarget As TreeNode = DirectCast(sender, TreeView).GetNodeAt(dropPt)
+            If dropTarget Is Nothing Then Exit Sub
             Dim sourceNode As TreeNode = DirectCast(e.Data.GetData("System.Windows.Forms.TreeNode"), TreeNode)
             frmStückzahl.lblEinheit.Text = CStr(sourceNode.Tag)
 
@@ -21,13 +22,13 @@ Partial Public Class frmNeuerZyklus
 
                 ' Unit and quantity share the Tag, e.g. unit "g" and input "5" give "g-5".
                 ' btnFertig_Click splits it at "-".
-                sourceNode.Tag = sourceNode.Tag & "-" & frmStückzahl.TextBox1.Text 'Einheit und Wert im Tag zusammenfassen
-            End If
+                Dim kopie As TreeNode = DirectCast(sourceNode.Clone(), TreeNode)
+                kopie.Tag = sourceNode.Tag & "-" & frmStückzahl.TextBox1.Text 'Einheit und Wert im Tag zusammenfassen
 
-            ' The copy is added so the source tree keeps its node. It carries the Tag as changed
-            ' above.
-            dropTarget.Nodes.Add(sourceNode.Clone())
-            dropTarget.Expand()
+                ' The copy is added so the source tree keeps its node and its Tag.
+                dropTarget.Nodes.Add(kopie)
+                dropTarget.Expand()
+            End If
 
         End If
 
@@ -114,12 +115,13 @@ Partial Public Class frmNeuerZyklus
 
     ''' <summary>
     ''' Each day node's Tag holds its Tag_ID. Each supplement under it is written twice: once as
-    ''' planned to tbl_Supplemente and once as actual to tbl_Supplemente_ist. Any exception leaves
-    ''' DialogResult unset, so the form stays open. Rows added before the failure stay in the data
-    ''' set.
+    ''' planned to tbl_Supplemente and once as actual to tbl_Supplemente_ist. Any exception is shown
+    ''' and leaves DialogResult unset, so the form stays open. Supplement rows added before the
+    ''' failure are removed from the data set again.
     ''' </summary>
     Private Sub btnFertig_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFertig.Click
 
+        Dim neueZeilen As New System.Collections.Generic.List(Of DataRow)
         Try
             For Each t As TreeNode In trvSupplementeTag.Nodes
                 If t.Level = 0 Then
@@ -139,6 +141,7 @@ Partial Public Class frmNeuerZyklus
                             supp_row.Menge = CDec(tmp(1))
                         End If
                         _daten.tbl_Supplemente.Rows.Add(supp_row)
+                        neueZeilen.Add(supp_row)
                         Dim supp_ist_row As dsData.tbl_Supplemente_istRow = _daten.tbl_Supplemente_ist.NewRow()
                         supp_ist_row.Tag_ID = id
                         supp_ist_row.Produktname = t2.Text
@@ -150,6 +153,7 @@ Partial Public Class frmNeuerZyklus
                             supp_ist_row.Menge = CSng(tmp(1))
                         End If
                         _daten.tbl_Supplemente_ist.Rows.Add(supp_ist_row)
+                        neueZeilen.Add(supp_ist_row)
                     Next
                 End If
             Next
@@ -161,7 +165,10 @@ Partial Public Class frmNeuerZyklus
 
 
         Catch ex As Exception
-
+            For Each zeile As DataRow In neueZeilen
+                If zeile.RowState <> DataRowState.Detached Then zeile.Table.Rows.Remove(zeile)
+            Next
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
