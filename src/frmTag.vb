@@ -47,7 +47,9 @@ Public Class frmTag
 
     End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim anzahlTage As Integer = _daten.tbl_Tage.Rows.Count
         CheckDatum(_einfügeDatum)
+        If _daten.tbl_Tage.Rows.Count = anzahlTage Then Exit Sub
 
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
@@ -108,23 +110,23 @@ Public Class frmTag
         ElseIf neuStart < 12 Then
             tagebuch.SelectionStart = 0
         Else
-            ' Each step back is the German weekday name's length plus one, so the insertion lands
-            ' before that day's heading. For example, Donnerstag is 10 letters, so the step is 11.
+            ' Each step back is the German weekday name's length plus two (the spaces before the date), so the insertion lands
+            ' before that day's heading. For example, Donnerstag is 10 letters, so the step is 12.
             Select Case CDate(Vortag).DayOfWeek
                 Case DayOfWeek.Monday
-                    tagebuch.SelectionStart = neuStart - 7
+                    tagebuch.SelectionStart = neuStart - 8
                 Case DayOfWeek.Tuesday
-                    tagebuch.SelectionStart = neuStart - 9
+                    tagebuch.SelectionStart = neuStart - 10
                 Case DayOfWeek.Wednesday
-                    tagebuch.SelectionStart = neuStart - 9
+                    tagebuch.SelectionStart = neuStart - 10
                 Case DayOfWeek.Thursday
-                    tagebuch.SelectionStart = neuStart - 11
+                    tagebuch.SelectionStart = neuStart - 12
                 Case DayOfWeek.Friday
-                    tagebuch.SelectionStart = neuStart - 8
+                    tagebuch.SelectionStart = neuStart - 9
                 Case DayOfWeek.Saturday
-                    tagebuch.SelectionStart = neuStart - 8
+                    tagebuch.SelectionStart = neuStart - 9
                 Case DayOfWeek.Sunday
-                    tagebuch.SelectionStart = neuStart - 8
+                    tagebuch.SelectionStart = neuStart - 9
             End Select
         End If
 
@@ -144,13 +146,18 @@ Public Class frmTag
             Case DayOfWeek.Sunday
                 Ausgabe = "Sonntag "
         End Select
-        tagebuch.SelectionFont = New Font("Arial", 10, FontStyle.Bold)
+        Dim fettSchrift As New Font("Arial", 10, FontStyle.Bold)
+        Dim normalSchrift As New Font("Arial", 10, FontStyle.Regular)
+        tagebuch.SelectionFont = fettSchrift
         tagebuch.SelectedText = vbCrLf & Ausgabe & " " & CStr(TagRow.Datum) & " - " & ZyklusName & " - " & TagRow.Kategorie
-        tagebuch.SelectionFont = New Font("Arial", 10, FontStyle.Regular)
+        tagebuch.SelectionFont = normalSchrift
         ' The regular font keeps the body text from being bold. The blank lines leave room to
         ' write under the heading.
         tagebuch.SelectedText = vbCrLf & vbCrLf & vbCrLf & vbCrLf & vbCrLf & vbCrLf & vbCrLf & vbCrLf & vbCrLf
         tagebuch.SaveFile(Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "\Peak-Log\Tagebuch.rtf")
+        fettSchrift.Dispose()
+        normalSchrift.Dispose()
+        tagebuch.Dispose()
     End Sub
     Private Function holeLetztenTag(ByVal datum As Date, ByVal Zyklus_ID As Integer) As Date
         Dim Row As DataRow
