@@ -45,7 +45,7 @@ Public Class ucTrainingsdaten
 				If CInt(Uhrzeit_d_MessungTextBox.Text) >= 0 And CInt(Uhrzeit_d_MessungTextBox.Text) <= 23 Then
 					' A bare hour from 0 to 23 becomes a full time, e.g. "7" is read as 7:00.
 					' Other entries are left to the binding.
-					_Trainingsdaten.Uhrzeit_der_Messung = CDate(Uhrzeit_d_MessungTextBox.Text + ":00")
+					_Trainingsdaten.Uhrzeit_der_Messung = CDate(CStr(CInt(Uhrzeit_d_MessungTextBox.Text)) + ":00")
 				End If
 
 			End If
