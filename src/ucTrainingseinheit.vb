@@ -21,7 +21,7 @@ Public Class ucTrainingseinheit
     End Sub
 
     Private Sub txtstartzeit_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtstartzeit.Validating
-        Dim pattern As String = "(([0-1][0-9])|([2][0-3]))"
+        Dim pattern As String = "^(([0-1][0-9])|([2][0-3]))$"
         Dim re As Regex = New Regex(pattern, RegexOptions.IgnorePatternWhitespace)
         Dim match As Match
         match = re.Match(txtstartzeit.Text)
