@@ -86,10 +86,10 @@ Public Class ErnährungDaten : Inherits BaseClass : Implements IEditableObject
 
     ''' <summary>
     ''' Fields are restored directly, bypassing the setters, so no CheckDec run and no
-    ''' DataStateChanged report happens on rollback. Without a prior BeginEdit the snapshot holds
-    ''' construction defaults (zeros and Nothing), and those become the current values.
+    ''' DataStateChanged report happens on rollback. Without a running edit nothing changes.
     ''' </summary>
     Public Sub CancelEdit() Implements System.ComponentModel.IEditableObject.CancelEdit
+        If Not mEdit Then Exit Sub
         mEdit = False
 
         _Ernährungs_ID = old_Ernährungs_ID

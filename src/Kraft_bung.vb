@@ -38,10 +38,11 @@ Public Class KraftÜbung
 
     ''' <summary>
     ''' Restores the snapshot straight into the fields, so no change is reported and no length check
-    ''' runs. Changes already reported by the setters stay reported. Without an earlier BeginEdit
-    ''' the fields fall back to Nothing and 0.
+    ''' runs. Changes already reported by the setters stay reported. Without a running edit nothing
+    ''' changes.
     ''' </summary>
     Public Sub CancelEdit() Implements IEditableObject.CancelEdit
+        If Not mEdit Then Exit Sub
         mEdit = False
         _ID = old_ID
         _Art = old_Art

@@ -34,6 +34,7 @@ Public Class Supplemente
     ''' <summary>Beendet die Bearbeitungs als auch den AddNew modus. Wiederherstellung der Originaldaten</summary>
     ''' <remarks>Gegestück zur BeginEdit Methode.</remarks>
     Public Sub CancelEdit() Implements System.ComponentModel.IEditableObject.CancelEdit
+        If Not mEdit Then Exit Sub
         ' The snapshot goes directly back into the fields, without validation or change reports.
         mEdit = False
         Me._Supplement_ID = Me.old_Supplement_ID

@@ -42,6 +42,7 @@ Public Class Trainingstag
     ''' <summary>Hebt die Änderungen auf und stellt den vorherigen status wieder her.</summary>
     ''' <remarks>Gegestück zur BeginEdit Methode.</remarks>
     Public Sub CancelEdit() Implements System.ComponentModel.IEditableObject.CancelEdit
+        If Not mEdit Then Exit Sub
         ' Values go back into the backing fields directly, so there are no range checks, no
         ' rounding and no DataStateChanged.
         mEdit = False

@@ -23,6 +23,7 @@ Public Class Trainingseinheit
     ''' <summary>Hebt die Änderungen auf und stellt den vorherigen status wieder her.</summary>
     ''' <remarks>Gegestück zur BeginEdit Methode.</remarks>
     Public Sub CancelEdit() Implements System.ComponentModel.IEditableObject.CancelEdit
+        If Not mEdit Then Exit Sub
         ' Values go directly back into the fields, so neither the "leer" substitution nor any
         ' change report runs.
         mEdit = False

@@ -32,6 +32,7 @@ Public Class AusdauerÜbung
     ''' snapshot.
     ''' </summary>
     Public Sub CancelEdit() Implements System.ComponentModel.IEditableObject.CancelEdit
+        If Not mEdit Then Exit Sub
         mEdit = False
         _art = old_art
         _ID = old_ID
