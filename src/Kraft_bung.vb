@@ -38,8 +38,9 @@ Public Class KraftÜbung
 
     ''' <summary>
     ''' Restores the snapshot straight into the fields, so no change is reported and no length check
-    ''' runs. Changes already reported by the setters stay reported. Without a running edit nothing
-    ''' changes.
+    ''' runs. The remark lives in the base class's Bemerkung property and goes back through its
+    ''' setter. Changes already reported by the setters stay reported. Without a running edit
+    ''' nothing changes.
     ''' </summary>
     Public Sub CancelEdit() Implements IEditableObject.CancelEdit
         If Not mEdit Then Exit Sub
@@ -53,7 +54,7 @@ Public Class KraftÜbung
         _Satz_soll = old_Satz_soll
         _Wh_soll = old_Wh_soll
         _Wh_ist = old_Wh_ist
-        _Bemerkung = old_Bemerkung
+        Bemerkung = old_Bemerkung
         _TE_ID = old_TE_ID
         _Leistung_ist = old_Leistung_ist
         _Leistung_soll = old_Leistung_soll
@@ -78,7 +79,7 @@ Public Class KraftÜbung
             old_Satz_soll = _Satz_soll
             old_Wh_soll = _Wh_soll
             old_Wh_ist = _Wh_ist
-            old_Bemerkung = _Bemerkung
+            old_Bemerkung = Bemerkung
             old_TE_ID = _TE_ID
             old_Leistung_ist = _Leistung_ist
             old_Leistung_soll = _Leistung_soll
