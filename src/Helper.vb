@@ -1883,30 +1883,31 @@ Public Class Helper
                 Else
                     Dim day As DateTime = CDate(d)
 
-                    ' Each offset equals the length of the weekday string written further down,
-                    ' for example 7 for "Montag " and 11 for "Donnerstag ". The insertion point
-                    ' therefore steps back from the found date by one weekday word.
+                    ' Each offset equals the length of the weekday string written further down
+                    ' plus the space after it, for example 8 for "Montag " and 12 for "Donnerstag ".
+                    ' The insertion point therefore steps back from the found date to the start of
+                    ' that day's heading.
                     Select Case day.DayOfWeek
                         Case DayOfWeek.Monday
-                            r.SelectionStart = pos - 7
+                            r.SelectionStart = pos - 8
 
                         Case DayOfWeek.Tuesday
-                            r.SelectionStart = pos - 9
+                            r.SelectionStart = pos - 10
 
                         Case DayOfWeek.Wednesday
-                            r.SelectionStart = pos - 9
+                            r.SelectionStart = pos - 10
 
                         Case DayOfWeek.Thursday
-                            r.SelectionStart = pos - 11
+                            r.SelectionStart = pos - 12
 
                         Case DayOfWeek.Friday
-                            r.SelectionStart = pos - 8
+                            r.SelectionStart = pos - 9
 
                         Case DayOfWeek.Saturday
-                            r.SelectionStart = pos - 8
+                            r.SelectionStart = pos - 9
 
                         Case DayOfWeek.Sunday
-                            r.SelectionStart = pos - 8
+                            r.SelectionStart = pos - 9
 
                     End Select
                 End If

@@ -196,7 +196,7 @@ Partial Public Class frmNeuerZyklus
                 If ZuFügeStelle2 = -1 Then
                     rtbTemp.SelectionStart = rtbTemp.Text.Length + 1
                 Else
-                    ' The largest offset below is 11, so a match before position 12 would give a
+                    ' The largest offset below is 12, so a match before position 12 would give a
                     ' negative start. Such a match is taken as the first heading of the document.
                     If ZuFügeStelle2 < 12 Then
                         rtbTemp.SelectionStart = 0
@@ -205,19 +205,19 @@ Partial Public Class frmNeuerZyklus
                         'einfügestelle 
                         Select Case CInt(CType(Zufügestelle, Date).DayOfWeek)
                             Case 1
-                                rtbTemp.SelectionStart = ZuFügeStelle2 - 7
+                                rtbTemp.SelectionStart = ZuFügeStelle2 - 8
                             Case 2
-                                rtbTemp.SelectionStart = ZuFügeStelle2 - 9
+                                rtbTemp.SelectionStart = ZuFügeStelle2 - 10
                             Case 3
-                                rtbTemp.SelectionStart = ZuFügeStelle2 - 9
+                                rtbTemp.SelectionStart = ZuFügeStelle2 - 10
                             Case 4
-                                rtbTemp.SelectionStart = ZuFügeStelle2 - 11
+                                rtbTemp.SelectionStart = ZuFügeStelle2 - 12
                             Case 5
-                                rtbTemp.SelectionStart = ZuFügeStelle2 - 8
+                                rtbTemp.SelectionStart = ZuFügeStelle2 - 9
                             Case 6
-                                rtbTemp.SelectionStart = ZuFügeStelle2 - 8
+                                rtbTemp.SelectionStart = ZuFügeStelle2 - 9
                             Case 0
-                                rtbTemp.SelectionStart = ZuFügeStelle2 - 8
+                                rtbTemp.SelectionStart = ZuFügeStelle2 - 9
                         End Select
 
                     End If
