@@ -73,6 +73,9 @@ Public Class EntityTests
         s.Menge = 9
         s.EndEdit()
         Assert.Equal(9.0F, s.Menge)
+        ' a cancel after the edit has ended keeps the values
+        s.CancelEdit()
+        Assert.Equal(9.0F, s.Menge)
 
         Dim e As New ErnährungDaten
         e.Körpergewicht = 70
@@ -80,6 +83,25 @@ Public Class EntityTests
         e.Körpergewicht = 90
         e.CancelEdit()
         Assert.Equal(70.0F, e.Körpergewicht)
+
+        ' an exercise's remark is the base class's Bemerkung
+        For Each ü As BaseÜbung In {New AusdauerÜbung, New KraftÜbung}
+            Dim bearbeitung = DirectCast(ü, ComponentModel.IEditableObject)
+            ü.Bemerkung = "locker"
+            bearbeitung.BeginEdit()
+            ü.Bemerkung = "hart"
+            bearbeitung.CancelEdit()
+            Assert.Equal("locker", ü.Bemerkung)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Nachtruhe_TakesADecimalComma_AndIgnoresTextThatIsNoNumber()
+        Dim t As New Trainingstag
+        t.Nachtruhe = "7,5"
+        t.Nachtruhe = ""
+        t.Nachtruhe = "lang"
+        Assert.Equal("7,5", t.Nachtruhe)
     End Sub
 
     <Fact>

@@ -71,6 +71,39 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub InsertedDay_IsRefusedOnATakenDate_AndItsDiaryHeadingGoesBeforeTheNextCycles()
+        Dim diary As String = IO.Path.Combine(DataFolder(), "Tagebuch.rtf")
+        Using rtb As New RichTextBox
+            rtb.Text = vbLf & "Donnerstag  05.03.2026 - Aufbau - Training" & vbLf & vbLf & "Montag  09.03.2026 - Kraft - Training" & vbLf
+            rtb.SaveFile(diary)
+        End Using
+        Dim zweiter As dsData.tbl_TageRow = data.Daten.tbl_Tage.Newtbl_TageRow()
+        zweiter.Datum = New Date(2026, 3, 5)
+        zweiter.Uhrzeit_d_Messung = zweiter.Datum
+        zweiter.Zyklus_ID = data.Daten.tbl_Zyklen.Addtbl_ZyklenRow("Kraft", 80D, "").Zyklus_ID
+        data.Daten.tbl_Tage.Addtbl_TageRow(zweiter)
+        Using frm As New frmTag
+            frm.Daten = data.Daten
+            frm.DatenVorlagen = vorlagen
+            frm.Zyklus_ID = data.Zyklus.Zyklus_ID
+            frm.EinfügeDatum = New Date(2026, 3, 2)
+            frm.Show()
+            frm.Button1.PerformClick()
+            Assert.Equal(DialogResult.None, frm.DialogResult)
+            Assert.StartsWith("Am 05.03.2026", frm.lblStatusNeuerTag.Text)
+
+            zweiter.Datum = New Date(2026, 3, 9)
+            frm.Button1.PerformClick()
+            Assert.Equal(DialogResult.OK, frm.DialogResult)
+        End Using
+        Using rtb As New RichTextBox
+            rtb.LoadFile(diary)
+            Dim neu As Integer = rtb.Text.IndexOf(vbLf & "Dienstag  03.03.2026 - Aufbau - Ruhe")
+            Assert.InRange(neu, 0, rtb.Text.IndexOf(vbLf & "Montag  09.03.2026 - Kraft"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub InsertedExercises_TakeTheNextPositions_AndADeleteClosesTheGap()
         Dim te As Integer = data.Einheit.Trainingseinheit_ID
         Using frm As New frmÜbungEinfügen

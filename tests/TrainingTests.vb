@@ -74,6 +74,21 @@ Public Class TrainingTests
         Assert.Equal("10", file.Sonstige(0).Dauer_soll)
     End Sub
 
+    Private Sub Verlasse(ByVal ctrl As UserControl, ByVal feld As TextBox, ByVal text As String)
+        feld.Text = text
+        ctrl.GetType().GetMethod(feld.Name & "_Validating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctrl, {feld, New System.ComponentModel.CancelEventArgs})
+    End Sub
+
+    <Fact>
+    Public Sub TimeFields_TakeABareHour_AndLeaveOtherTextToTheirBinding()
+        Verlasse(page.ctrlTrainingsdaten, page.ctrlTrainingsdaten.Uhrzeit_d_MessungTextBox, "6,8")
+        Assert.Equal(New TimeSpan(7, 0, 0), page.ctrlTrainingsdaten.Trainingsdaten.Uhrzeit_der_Messung.TimeOfDay)
+        Knoten(0)
+        Verlasse(page.ctrlTE, page.ctrlTE.txtstartzeit, "123")
+        Verlasse(page.ctrlTE, page.ctrlTE.txtstartzeit, "18")
+        Assert.Equal(New TimeSpan(18, 0, 0), page.ctrlTE.TEDaten.Startzeit.TimeOfDay)
+    End Sub
+
     <Fact>
     Public Sub SwitchingToACycleWithFewerDays_ShowsItsDay()
         Dim zyklus As dsData.tbl_ZyklenRow = data.Daten.tbl_Zyklen.Addtbl_ZyklenRow("Test", 80D, "")

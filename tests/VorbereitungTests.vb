@@ -138,6 +138,19 @@ Public Class VorbereitungTests
     End Sub
 
     <Fact>
+    Public Sub NewTemplate_TakesNameAndRemarkOfTheFullLength()
+        Using frm As New frmNeueTE
+            frm.DatenVorlagen = vorlagen
+            frm.Show()
+            frm.txtTEName.Text = New String("x"c, 30)
+            frm.txtTEBemerkung.Text = New String("y"c, 100)
+            frm.Button1.PerformClick()
+            Assert.Equal(DialogResult.OK, frm.DialogResult)
+        End Using
+        Assert.Contains(New String("x"c, 30), vorlagen.Trainingseinheiten.Rows.Cast(Of dsVorlagen.TrainingseinheitenRow)().Select(Function(r) r.Name))
+    End Sub
+
+    <Fact>
     Public Sub Supplement_IsAddedAndDeleted()
         page.txtSupplementname.Text = "Zink"
         page.txtSupplementEinheit.Text = "mg"
