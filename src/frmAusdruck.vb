@@ -68,7 +68,6 @@ Public Class frmAusdruck
             ' CheckState converts Unchecked to False and both Checked and Indeterminate to True.
             ' The report receives the text "True" or "False".
             par(1) = New ReportParameter("FillBackground", CStr(CBool(cboSchatten.CheckState)))
-            rpt = New LocalReport
             ' rpt refers to the viewer's own LocalReport, so the path and data sources set below
             ' apply to the preview shown.
             rpt = reportView.LocalReport
@@ -109,7 +108,6 @@ Public Class frmAusdruck
             Dim par(1) As ReportParameter
             par(0) = New ReportParameter("NameSportler", My.Settings.Vorname & " " & My.Settings.Nachname)
             par(1) = New ReportParameter("FillBackground", CStr(CBool(cboSchatten.CheckState)))
-            rpt = New LocalReport
             rpt = reportView.LocalReport
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\reports\Uebersicht.rdlc") Then
                 rpt.ReportPath = Application.StartupPath & "\reports\Uebersicht.rdlc"
@@ -147,7 +145,6 @@ Public Class frmAusdruck
             par(0) = New ReportParameter("NameSportler", My.Settings.Vorname & " " & My.Settings.Nachname)
             par(1) = New ReportParameter("FillBackground", CStr(CBool(cboSchatten.CheckState)))
 
-            rpt = New LocalReport
             rpt = reportView.LocalReport
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\reports\Wochenplan.rdlc") Then
                 rpt.ReportPath = Application.StartupPath & "\reports\Wochenplan.rdlc"
@@ -192,7 +189,6 @@ Public Class frmAusdruck
             ' the date in the current culture's short format.
             par(2) = New ReportParameter("Tagesdatum", Me.HoleWochentag(dtVon.Value, True) & " - " & dtVon.Value.ToShortDateString)
 
-            rpt = New LocalReport
             rpt = reportView.LocalReport
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\reports\Tagesplan.rdlc") Then
                 rpt.ReportPath = Application.StartupPath & "\reports\Tagesplan.rdlc"
@@ -235,7 +231,6 @@ Public Class frmAusdruck
             Dim par(1) As ReportParameter
             par(0) = New ReportParameter("NameSportler", My.Settings.Vorname & " " & My.Settings.Nachname)
             par(1) = New ReportParameter("FillBackground", CStr(CBool(cboSchatten.CheckState)))
-            rpt = New LocalReport
             rpt = reportView.LocalReport
             If My.Computer.FileSystem.FileExists(Application.StartupPath & "\reports\Ernaehrungsplan.rdlc") Then
                 rpt.ReportPath = Application.StartupPath & "\reports\Ernaehrungsplan.rdlc"

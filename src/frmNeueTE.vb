@@ -26,7 +26,6 @@ Public Class frmNeueTE
         ' Saves only while neither text box has a length error set.
         If ErrorProvider1.GetError(txtTEName) = "" And _
            ErrorProvider1.GetError(txtTEBemerkung) = "" Then
-            Dim datenVorlagen As New dsVorlagen
             Dim rowTrainingseinheit As dsVorlagen.TrainingseinheitenRow = _datenVorlagen.Trainingseinheiten.NewRow
             rowTrainingseinheit.Name = txtTEName.Text
             If txtTEBemerkung.Text.Length = 0 Then

@@ -1,5 +1,4 @@
 Option Compare Text
-Imports System.Text.RegularExpressions
 Public Class ucTrainingsdaten
 	Dim clsHelper As Helper
 	Public Event Datenspeichern()
@@ -34,8 +33,6 @@ Public Class ucTrainingsdaten
 #End Region
 
 	Private Sub Uhrzeit_d_MessungTextBox_Validating(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Uhrzeit_d_MessungTextBox.Validating
-		Dim reg As New Regex("(([0-1][0-9])|([2][0-3]):([0-5][0-9]))", RegexOptions.IgnorePatternWhitespace)
-		Dim ma As Match = reg.Match(Uhrzeit_d_MessungTextBox.Text)
 		Dim changedText As String = ""
 
 		changedText = Uhrzeit_d_MessungTextBox.Text
