@@ -63,15 +63,14 @@ Public Class SonstigeÜbung
     ''' <summary>Hebt die Änderungen auf und stellt den vorherigen status wieder her.</summary>
     ''' <remarks>Gegestück zur BeginEdit Methode.</remarks>
     Public Sub CancelEdit() Implements System.ComponentModel.IEditableObject.CancelEdit
+        If Not mEdit Then Exit Sub
         ' Values go straight back into the fields, so CheckText and DataStateChanged do not run on
         ' cancel.
-        If mEdit Then
-            mEdit = False
-            Me._ID = Me.old_ID
-            Me._Dauer_soll = Me.old_Dauer_soll
-            Me._Dauer_ist = Me.old_Dauer_ist
-            Me._TE_ID = old_TE_ID
-        End If
+        mEdit = False
+        Me._ID = Me.old_ID
+        Me._Dauer_soll = Me.old_Dauer_soll
+        Me._Dauer_ist = Me.old_Dauer_ist
+        Me._TE_ID = old_TE_ID
 
         ' After the first CancelEdit or EndEdit the object is never treated as new again.
         If mIsNew Then mIsNew = False
