@@ -110,8 +110,9 @@ Public Class frmTag
         ElseIf neuStart < 12 Then
             tagebuch.SelectionStart = 0
         Else
-            ' Each step back is the German weekday name's length plus two (the spaces before the date), so the insertion lands
-            ' before that day's heading. For example, Donnerstag is 10 letters, so the step is 12.
+            ' Each step back is the German weekday name's length plus the two spaces before the
+            ' date, so the insertion lands before that day's heading. For example, Donnerstag is 10
+            ' letters, so the step is 12.
             Select Case CDate(Vortag).DayOfWeek
                 Case DayOfWeek.Monday
                     tagebuch.SelectionStart = neuStart - 8
