@@ -28,6 +28,7 @@ Public Class MainForm
         'Laden der Trainingsdaten
         daten = New dsData
         datenVorlagen = New dsVorlagen
+        loaderror = False
         Try
             'Laden der Vorlagen
             datenVorlagen.ReadXml(System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\Peak-Log\Vorlagen.xml")
@@ -95,6 +96,7 @@ Public Class MainForm
         If My.Settings.Kennwort.Length >= 6 Then
             If checkPW() = False Then
                 Me.Close()
+                Exit Sub
             End If
         End If
 
@@ -117,6 +119,7 @@ Public Class MainForm
                         Me.TrainingToolStripMenuItem.Checked = False
                         Me.VorbereitungToolStripMenuItem.Checked = True
                     Else
+                        ctrlVorbereitung.Dataset = datenVorlagen
                         reloadDataset = False
                     End If
             End Select
@@ -182,6 +185,7 @@ Public Class MainForm
     End Sub
 
     Private Sub ShowVorbereitung()
+        If Not IsNothing(ctrlVorbereitung) Then ctrlVorbereitung.Dispose()
         ctrlVorbereitung = New ucVorbereitung
         ctrlVorbereitung.Parent = Me.Panel1
         ctrlVorbereitung.Dock = DockStyle.Fill
@@ -256,6 +260,7 @@ Public Class MainForm
         OpenFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\Peak-Log\"
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             If CheckXMLFile(OpenFileDialog1.FileName) Then
+                SaveData()
                 My.Settings.Datendatei = OpenFileDialog1.FileName
                 reloadDataset = True
                 LoadData()
@@ -268,6 +273,7 @@ Public Class MainForm
     Private Sub NeueTrainingsdateiToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NeueTrainingsdateiToolStripMenuItem.Click
         SaveFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) + "\Peak-Log\"
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
+            SaveData()
             My.Settings.Datendatei = SaveFileDialog1.FileName
             daten.Clear()
             SaveData()

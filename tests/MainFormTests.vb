@@ -51,6 +51,40 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub LoadingAgain_AfterAFailedLoad_SavesAgain_WithOnePageOnTheNewTemplates()
+        Dim file As String = TrainingFile("Konfiguration")
+        Using form As New MainForm
+            form.Show()
+            SetzeFeld(form, "loaderror", True)
+            Aufruf(form, "LoadData")
+            Assert.Single(form.Panel1.Controls)
+            SetzeFeld(form, "reloadDataset", True)
+            Aufruf(form, "LoadData")
+            Assert.Same(Field(form, "datenVorlagen"), DirectCast(form.Panel1.Controls(0), ucVorbereitung).Dataset)
+            DirectCast(Field(form, "daten"), dsData).tbl_Zyklen.Addtbl_ZyklenRow("Wettkampf", 75D, "")
+            Aufruf(form, "SaveData")
+        End Using
+        Dim daten As New dsData
+        daten.ReadXml(file)
+        Assert.Equal(2, daten.tbl_Zyklen.Count)
+    End Sub
+
+    <Fact>
+    Public Sub CancelledLogin_ClosesTheProgram_WithoutLoadingTheData()
+        TrainingFile("Konfiguration")
+        Settings.Kennwort = "abcdef"
+        Dim abbrechen As New Timer With {.Interval = 200}
+        AddHandler abbrechen.Tick, Sub() Application.OpenForms.OfType(Of frmAnmeldung)().ToList().ForEach(Sub(f) f.Cancel.PerformClick())
+        abbrechen.Start()
+        Dim form As New MainForm
+        form.Show()
+        abbrechen.Stop()
+        Settings.Kennwort = ""
+        Assert.Null(Field(form, "daten"))
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
     Public Sub Password_FromFrmKennwort_IsAcceptedByTheLogin_AWrongOneRefused()
         Using kennwort As New frmKennwort, anmeldung As New frmAnmeldung
             kennwort.Show()

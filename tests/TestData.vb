@@ -69,6 +69,10 @@ Friend Module TestData
     Friend Function Field(ByVal target As Object, ByVal name As String) As Object
         Return target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(target)
     End Function
+
+    Friend Sub SetzeFeld(ByVal target As Object, ByVal name As String, ByVal value As Object)
+        target.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(target, value)
+    End Sub
 End Module
 
 ''' <summary>A training file with one cycle of three days; the first day holds a unit with one
