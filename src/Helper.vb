@@ -16,11 +16,12 @@ Public Class Helper
     ''' <remarks></remarks>
     Friend Sub SaveData()
 
-        ' The whole dataset is written to the file named in My.Settings.Datendatei. Any exception
-        ' is caught and dropped, so callers get no sign of a failed write.
+        ' The whole dataset is written to the file named in My.Settings.Datendatei. A failed write
+        ' is reported, so the user knows the changes were not saved.
         Try
             _daten.WriteXml(My.Settings.Datendatei)
         Catch ex As Exception
+            MessageBox.Show("Die Trainingsdaten konnten nicht gespeichert werden!" + vbCrLf + ex.Message, "Datenfehler", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
 
     End Sub
@@ -127,10 +128,10 @@ Public Class Helper
                 If Not ErnährungDataRows(0).IsEiweiß_g_kg_sollNull Then
                     .Eiweiß_g_kg_Soll = Convert.ToSingle(ErnährungDataRows(0).Eiweiß_g_kg_soll)
                 End If
-                If Not ErnährungDataRows(0).Ernährung_kcal_ist Then
+                If Not ErnährungDataRows(0).IsErnährung_kcal_istNull Then
                     .Ernährung_kcal_Ist = Convert.ToSingle(ErnährungDataRows(0).Ernährung_kcal_ist)
                 End If
-                If Not ErnährungDataRows(0).Ernährung_kcal_soll Then
+                If Not ErnährungDataRows(0).IsErnährung_kcal_sollNull Then
                     .Ernährung_kcal_Soll = Convert.ToSingle(ErnährungDataRows(0).Ernährung_kcal_soll)
                 End If
                 If Not ErnährungDataRows(0).IsKohlenhydrate_g_istNull Then
@@ -495,7 +496,7 @@ Public Class Helper
             End If
             .Trainingseinheiten = HoleTrainingseinheiten(.Tag_ID)
             .Supplemente = HoleSupplemente(.Tag_ID)
-            .ErnährungDaten = HoleErnährungsdaten(.Tag_ID)
+            .ErnährungDaten = HoleErnährungsdaten(row.Zyklus_ID)
             ' Cleared after every assignment above, so no flag raised while filling the object
             ' survives.
             .IsDirty = False
@@ -1301,8 +1302,8 @@ Public Class Helper
                 e = e + te.Item("Name") & " "
             Next
             For Each ernaehrung As dsData.tbl_ErnährungRow In _daten.tbl_Ernährung.Select("Tag_ID=" & tag.Item("Tag_ID"))
-                If Not ernaehrung.IsErnährung_kcal_sollNull Then
-                    row.Ernaehrung = ernaehrung.Kategorie_soll
+                If Not ernaehrung.IsKategorie_sollNull Then
+                    e3 = ernaehrung.Kategorie_soll
                 End If
                 If Not ernaehrung.IsFett_g_sollNull Then
                     row.Fett = ernaehrung.Fett_g_soll
@@ -1320,7 +1321,9 @@ Public Class Helper
             Next
             row.Trainingseinheiten = e
             row.Ernaehrung = e3
-            row.Tagesbemerkung = tag.Item("Bemerkung")
+            If Not tag.IsBemerkungNull Then
+                row.Tagesbemerkung = tag.Bemerkung
+            End If
             d.tbl_Uebersichtsjournal.Rows.Add(row)
 
         Next
@@ -1413,11 +1416,11 @@ Public Class Helper
         r2 = _daten.tbl_Tage.Select("Zyklus_ID=" & ID, "Datum desc")
         biscw = gCalendar.GetWeekOfYear(r(0).Item("Datum"), dayRule, firstDay)
         Voncw = gCalendar.GetWeekOfYear(r2(0).Item("Datum"), dayRule, firstDay)
-        vonbis(0) = "KW - " & biscw.ToString & " " & DateTime.Now.Year.ToString & " bis KW - " & Voncw.ToString & " " & DateTime.Now.Year.ToString
+        vonbis(0) = "KW - " & biscw.ToString & " " & CDate(r(0).Item("Datum")).Year.ToString & " bis KW - " & Voncw.ToString & " " & CDate(r2(0).Item("Datum")).Year.ToString
 
-        ' The duration is the difference of the two week numbers. Example: first day in week 10
-        ' and last day in week 14 give "4 Wochen".
-        vonbis(1) = (Voncw - biscw).ToString & " Wochen"
+        ' The duration counts the week starts between the first and the last day, so it holds across
+        ' a year change too. Example: first day in week 10 and last day in week 14 give "4 Wochen".
+        vonbis(1) = DateDiff(DateInterval.WeekOfYear, CDate(r(0).Item("Datum")), CDate(r2(0).Item("Datum")), FirstDayOfWeek.Monday).ToString & " Wochen"
         Return vonbis
 
     End Function

@@ -28,6 +28,20 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub HelperJournalAndPeriod_TakeTheNutritionCategory_ADayWithoutRemark_AndTheCyclesYears()
+        Dim helper As New Helper(data.Daten, New dsVorlagen)
+        data.Daten.tbl_Ernährung(0).Kategorie_soll = "Aufbau"
+        ' as read from a training file whose day lacks the remark
+        data.Tage(1).SetBemerkungNull()
+        Assert.Equal("Aufbau", helper.HoleUebersichtsjournal(Montag, Montag.AddDays(2)).tbl_Uebersichtsjournal(0).Ernaehrung)
+
+        data.Tage(2).Datum = New Date(2027, 1, 5)
+        Dim periode = helper.HolePeriodisierung(Montag, Montag).tbl_Peridoden(0)
+        Assert.Equal("KW - 10 2026 bis KW - 1 2027", periode.vonbis)
+        Assert.Equal("44 Wochen", periode.Dauer)
+    End Sub
+
+    <Fact>
     Public Sub Wochenplan_CoversTheWeekFromTheStartDay()
         Dim plan = report.DruckeWochenplan(Montag, Montag)
         Assert.Equal(3, plan.tbl_Wochenplan.Count)

@@ -41,6 +41,17 @@ Public Class TabTests
     End Sub
 
     <Fact>
+    Public Sub Day_CarriesTheNutritionOfItsCycle_AndARowWithoutCaloriesIsRead()
+        Dim helper As New Helper(data.Daten, New dsVorlagen)
+        Dim ernährung As dsData.tbl_ErnährungRow = data.Daten.tbl_Ernährung.Select("Tag_ID=" & data.Tage(1).Tag_ID)(0)
+        Assert.Contains(ernährung.Ernährungs_ID, helper.HoleTrainingsTag(data.Tage(1).Tag_ID).ErnährungDaten.Select(Function(n) n.Ernährungs_ID))
+        ' as read from a training file whose nutrition entry lacks the calories
+        ernährung.SetErnährung_kcal_istNull()
+        ernährung.SetErnährung_kcal_sollNull()
+        Assert.Equal(0!, helper.GetErnährungreiheProTag(data.Tage(1).Tag_ID).Ernährung_kcal_Ist)
+    End Sub
+
+    <Fact>
     Public Sub Supplement_WithoutQuantityIsNotAdded_OneWithIsAddedAndDeleted()
         Klick(page.btnSupplementHinzufügen)
         Assert.Equal(0, page.lsvSupplemente_ist.Items.Count)
