@@ -99,6 +99,8 @@ Partial Public Class ucVorbereitung
         ' DragOver and DragDrop fire in the meantime.
         dragnode = True
         DoDragDrop(e.Item, DragDropEffects.Move)
+        ' Also ends a drag that was cancelled or dropped outside the tree.
+        dragnode = False
     End Sub
     ''' <summary>
     ''' Moves the row at alterIndex to neuerIndex and shifts the rows in between by one. Example:
@@ -182,15 +184,12 @@ Partial Public Class ucVorbereitung
 
     Private Sub btnUnterschrift_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUnterschrift.Click
         Dim myCallback As Image.GetThumbnailImageAbort = New Image.GetThumbnailImageAbort(AddressOf Me.callback)
-        ofdUnterschrift.ShowDialog()
-        ' Any exception from here on is swallowed and not reported.
+        If ofdUnterschrift.ShowDialog() <> DialogResult.OK Then Exit Sub
+        ' Any exception from here on is reported, and the setting keeps its former file.
         Try
             ' Target is the chosen file's name placed under Documents\Peak-Log. For example,
             ' C:\Bilder\sig.png becomes <Documents>\Peak-Log\sig.png.
             Dim myunterschrift = System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "Peak-Log", System.IO.Path.GetFileName(ofdUnterschrift.FileName))
-            ' The setting is updated before the file is written, so it holds this path even if the
-            ' save below is declined or throws.
-            My.Settings.Unterschriftdatei = myunterschrift
             Dim myimage As Image = Image.FromFile(ofdUnterschrift.FileName)
             ' An image wider than 160 or taller than 120 is scaled to exactly 160x120. A 320x100
             ' image therefore ends up 160x120.
@@ -201,16 +200,19 @@ Partial Public Class ucVorbereitung
                 ' Overwrites only on an explicit Yes. The default button is No.
                 If MessageBox.Show("Wollen sie die bestehende Datei überschreiben?", "Datei existiert bereits", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                     myimage.Save(myunterschrift)
+                    My.Settings.Unterschriftdatei = myunterschrift
                     picUnterschrift.Image = myimage
                     picUnterschrift.Visible = True
                     Me.btndelUnterschrift.Enabled = True
                 End If
             Else
                 myimage.Save(myunterschrift)
+                My.Settings.Unterschriftdatei = myunterschrift
                 picUnterschrift.Image = myimage
                 Me.btndelUnterschrift.Enabled = True
             End If
         Catch ex As Exception
+            MessageBox.Show("Die Unterschrift konnte nicht geladen werden!" + vbCrLf + ex.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
 
     End Sub
@@ -281,7 +283,8 @@ Partial Public Class ucVorbereitung
         ' Selects the node under the pointer so the context menu acts on it.
         trvTE.SelectedNode = trvTE.GetNodeAt(e.X, e.Y)
         currentnode = trvTE.SelectedNode
-        If e.Button = MouseButtons.Right Then
+        ' Empty space under the pointer selects no node, and the menu stays closed.
+        If e.Button = MouseButtons.Right AndAlso trvTE.SelectedNode IsNot Nothing Then
             ' Child nodes at level 1 cannot be renamed through this menu; only units can.
             If trvTE.SelectedNode.Level = 1 Then
                 TEUmbenennen.Enabled = False
@@ -367,8 +370,8 @@ Partial Public Class ucVorbereitung
 
     Private Sub lsvÜbungen_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lsvÜbungen.MouseDown
         If e.Button = MouseButtons.Right Then
-            ' The menu opens only for clicks within the first column's width.
-            If Not e.X > lsvÜbungen.Columns(0).Width Then
+            ' The menu opens only for clicks on an item within the first column's width.
+            If Not e.X > lsvÜbungen.Columns(0).Width AndAlso lsvÜbungen.GetItemAt(e.X, e.Y) IsNot Nothing Then
                 With CMenuÜbung
                     .Show()
                     .Top = MousePosition.Y

@@ -137,6 +137,27 @@ Public Class VorbereitungTests
         Assert.Equal({"Laufen", "Kniebeugen"}, namenB())
     End Sub
 
+    Private Sub Rechtsklick(ByVal ctrl As Control, ByVal handler As String, ByVal y As Integer)
+        page.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page, {ctrl, New MouseEventArgs(MouseButtons.Right, 1, 5, y, 0)})
+    End Sub
+
+    <Fact>
+    Public Sub RightClick_OpensTheMenus_OnlyOverANodeOrAnItem()
+        vorlagen.Trainingseinheiten.AddTrainingseinheitenRow("A", "", "")
+        vorlagen.Übungen.AddÜbungenRow("Kniebeuge", "Kraft", "kg")
+        page.Dataset = vorlagen
+        page.TabControl1.SelectedIndex = 2
+        Rechtsklick(page.lsvÜbungen, "lsvÜbungen_MouseDown", page.lsvÜbungen.Height - 5)
+        Assert.False(page.CMenuÜbung.Visible)
+        Rechtsklick(page.lsvÜbungen, "lsvÜbungen_MouseDown", page.lsvÜbungen.Items(0).Bounds.Top + 2)
+        Assert.True(page.CMenuÜbung.Visible)
+        page.CMenuÜbung.Close()
+
+        page.TabControl1.SelectedIndex = 3
+        Rechtsklick(page.trvTE, "trvTE_MouseDown", page.trvTE.Height - 5)
+        Assert.False(page.CMenuTE.Visible)
+    End Sub
+
     <Fact>
     Public Sub NewTemplate_TakesNameAndRemarkOfTheFullLength()
         Using frm As New frmNeueTE
