@@ -181,7 +181,7 @@ Public Class MenuTests
                 frm.lsvErgebnis.Items(0).Selected = True
                 frm.Button2.PerformClick()
                 Assert.Equal(DialogResult.OK, frm.DialogResult)
-                page.GetType().GetMethod("GeheZu", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page, {frm.GesuchterZyklus, frm.GesuchterTag})
+                Aufruf(page, "GeheZu", frm.GesuchterZyklus, frm.GesuchterTag)
             End Using
             Assert.Equal("Dienstag, " & New Date(2026, 3, 3).ToShortDateString, page.lblAktuellerTag.Text)
         End Using

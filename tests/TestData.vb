@@ -62,8 +62,8 @@ Friend Module TestData
         Return page
     End Function
 
-    Friend Sub Aufruf(ByVal target As Object, ByVal name As String)
-        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, Nothing)
+    Friend Sub Aufruf(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object)
+        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
     End Sub
 
     Friend Function Field(ByVal target As Object, ByVal name As String) As Object

@@ -76,7 +76,7 @@ Public Class TrainingTests
 
     Private Sub Verlasse(ByVal ctrl As UserControl, ByVal feld As TextBox, ByVal text As String)
         feld.Text = text
-        ctrl.GetType().GetMethod(feld.Name & "_Validating", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctrl, {feld, New System.ComponentModel.CancelEventArgs})
+        Aufruf(ctrl, feld.Name & "_Validating", feld, New System.ComponentModel.CancelEventArgs)
     End Sub
 
     <Fact>

@@ -113,10 +113,10 @@ Public Class VorbereitungTests
     End Sub
 
     Private Sub Ziehe(ByVal node As TreeNode, ByVal ziel As TreeNode)
-        page.GetType().GetField("dragnode", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(page, True)
+        SetzeFeld(page, "dragnode", True)
         page.trvTE.SelectedNode = ziel
         Dim args As New DragEventArgs(New DataObject("System.Windows.Forms.TreeNode", node), 0, 0, 0, DragDropEffects.Move, DragDropEffects.Move)
-        page.GetType().GetMethod("trvTE_DragDrop", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page, {page.trvTE, args})
+        Aufruf(page, "trvTE_DragDrop", page.trvTE, args)
     End Sub
 
     <Fact>
@@ -138,7 +138,7 @@ Public Class VorbereitungTests
     End Sub
 
     Private Sub Rechtsklick(ByVal ctrl As Control, ByVal handler As String, ByVal y As Integer)
-        page.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(page, {ctrl, New MouseEventArgs(MouseButtons.Right, 1, 5, y, 0)})
+        Aufruf(page, handler, ctrl, New MouseEventArgs(MouseButtons.Right, 1, 5, y, 0))
     End Sub
 
     <Fact>
